@@ -1,0 +1,9 @@
+namespace EditLib
+{
+	public enum InvalidOptionConstants
+	{
+		ShowData,
+		HideData,
+		ClearData
+	}
+}

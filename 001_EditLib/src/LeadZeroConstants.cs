@@ -1,0 +1,9 @@
+namespace EditLib
+{
+	public enum LeadZeroConstants
+	{
+		LeadZeroInternational,
+		NoLeadingZero,
+		LeadingZero
+	}
+}

@@ -1,0 +1,10 @@
+namespace EditLib
+{
+	public enum NoSpecialKeysConstants
+	{
+		AllKeysEnabled,
+		InputProKeysDisabled,
+		EditKeysDisabled,
+		AllKeysDisabled
+	}
+}

@@ -1,0 +1,8 @@
+namespace EditLib
+{
+	public enum OLEBoolDropModeConstants
+	{
+		fpOLEBoolDropNone,
+		fpOLEBoolDropManual
+	}
+}

@@ -1,0 +1,9 @@
+namespace EditLib
+{
+	public enum OLEDropModeConstants
+	{
+		fpOLEDropNone,
+		fpOLEDropManual,
+		fpOLEDropAutomatic
+	}
+}

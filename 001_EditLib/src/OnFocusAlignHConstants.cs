@@ -1,0 +1,10 @@
+namespace EditLib
+{
+	public enum OnFocusAlignHConstants
+	{
+		OnFocusAlignHDefault,
+		OnFocusAlignHLeft,
+		OnFocusAlignHCenter,
+		OnFocusAlignHRight
+	}
+}

@@ -1,0 +1,10 @@
+namespace EditLib
+{
+	public enum OnFocusAlignVConstants
+	{
+		OnFocusAlignVDefault,
+		OnFocusAlignVTop,
+		OnFocusAlignVCenter,
+		OnFocusAlignVBottom
+	}
+}

@@ -1,0 +1,11 @@
+namespace EditLib
+{
+	public enum OnFocusPositionConstants
+	{
+		OnFocusPositionEnd,
+		OnFocusPositionBeginning,
+		OnFocusPositionPrevious,
+		OnFocusPositionPointer,
+		OnFocusPositionSpecial
+	}
+}

@@ -1,0 +1,10 @@
+namespace EditLib
+{
+	public enum PopUpTypeConstants
+	{
+		PopDefault,
+		PopCalendar,
+		PopClock,
+		PopBoth
+	}
+}

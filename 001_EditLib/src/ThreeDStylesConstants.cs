@@ -1,0 +1,9 @@
+namespace EditLib
+{
+	public enum ThreeDStylesConstants
+	{
+		ThreeDStylesNone,
+		ThreeDStylesLowered,
+		ThreeDStylesRaised
+	}
+}

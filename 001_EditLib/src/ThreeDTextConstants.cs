@@ -1,0 +1,11 @@
+namespace EditLib
+{
+	public enum ThreeDTextConstants
+	{
+		ThreeDTextNone,
+		ThreeDTextLowered,
+		ThreeDTextRaised,
+		ThreeDTextLoweredShading,
+		ThreeDTextRaisedShading
+	}
+}

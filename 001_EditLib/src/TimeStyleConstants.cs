@@ -1,0 +1,9 @@
+namespace EditLib
+{
+	public enum TimeStyleConstants
+	{
+		timestyleInternational,
+		t12Hour,
+		t24Hour
+	}
+}

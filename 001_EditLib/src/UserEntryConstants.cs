@@ -1,0 +1,8 @@
+namespace EditLib
+{
+	public enum UserEntryConstants
+	{
+		UserEntryFormatted,
+		UserEntryFreeFormat
+	}
+}

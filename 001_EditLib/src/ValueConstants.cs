@@ -1,0 +1,9 @@
+namespace EditLib
+{
+	public enum ValueConstants
+	{
+		ValueFalse,
+		ValueTrue,
+		ValueGrayed
+	}
+}

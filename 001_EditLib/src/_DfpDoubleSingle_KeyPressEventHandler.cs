@@ -1,0 +1,7 @@
+namespace EditLib
+{
+    using System.Runtime.InteropServices;
+
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public delegate void _DfpDoubleSingle_KeyPressEventHandler(ref short KeyAscii);
+}

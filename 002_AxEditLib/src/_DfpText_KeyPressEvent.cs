@@ -1,0 +1,13 @@
+namespace AxEditLib
+{
+    public class _DfpText_KeyPressEvent
+    {
+        public _DfpText_KeyPressEvent(short keyAscii)
+        {
+            this.keyAscii = keyAscii;
+        }
+
+        public short keyAscii;
+    }
+
+}
