@@ -45,7 +45,7 @@ namespace EditLib
         {
             // Calls this class's Finalize directly instead of waiting for the garbage collector to
             // run it.
-            this.Finalize();
+            typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
             // Must come after the Finalize call. It stops the GC from running the finalizer for
             // this object later, so the same work is not done a second time on collection.
             GC.SuppressFinalize(this);

@@ -4,65 +4,45 @@ using System.Runtime.CompilerServices;
 
 namespace EditLib
 {
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_AdvanceEventHandler(short Direction, ref short AutoAdvance);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_ButtonHitEventHandler(ref short Button, ref short NewIndex);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_ChangeEventHandler();
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_ChangeModeEventHandler(ref short EditMode);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_ClickEventHandler(ref short Button);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_DblClickEventHandler(ref short Button);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_InvalidDataEventHandler(ref int NextWnd);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_KeyDownEventHandler(ref short KeyCode, ref short Shift);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_KeyPressEventHandler(ref short KeyAscii);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_KeyUpEventHandler(ref short KeyCode, short Shift);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_MouseDownEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_MouseMoveEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_MouseUpEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_OLECompleteDragEventHandler([In, Out] ref int Effect);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_OLEDragDropEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref EditLib.fpDataObject Data, [In, Out] ref int Effect, [In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_OLEDragOverEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref EditLib.fpDataObject Data, [In, Out] ref int Effect, [In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y, [In, Out] ref short State);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_OLEGiveFeedbackEventHandler([In, Out] ref int Effect, [In, Out] ref bool DefaultCursors);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_OLESetDataEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref EditLib.fpDataObject Data, [In, Out] ref short DataFormat);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpCurrency_OLEStartDragEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref EditLib.fpDataObject Data, [In, Out] ref int AllowedEffects);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpCurrency_UserErrorEventHandler(short ErrorCode, ref short AutoBeep);
 	[Guid("DD55D140-EBF7-11D0-8810-0000C0E5948C")]
 	[TypeLibType(((short) (4096)))]
@@ -111,44 +91,31 @@ namespace EditLib
 		[DispId(16), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
 		void OLEStartDrag([In, Out, MarshalAs(UnmanagedType.Interface)] ref EditLib.fpDataObject Data, [In, Out] ref int AllowedEffects);
 	}
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_AdvanceEventHandler(short Direction, ref short AutoAdvance);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_ButtonHitEventHandler(ref short Button, ref short NewIndex);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_ChangeEventHandler();
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_ChangeModeEventHandler(ref short EditMode);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_ClickEventHandler(ref short Button);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_DblClickEventHandler(ref short Button);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpDateTime_InvalidDataEventHandler(ref int NextWnd);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpDateTime_KeyDownEventHandler(ref short KeyCode, ref short Shift);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpDateTime_KeyPressEventHandler(ref short KeyAscii);
-	[TypeLibType(((short) (16)))]
 	[ComVisible(false)]
 	public delegate void _DfpDateTime_KeyUpEventHandler(ref short KeyCode, short Shift);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpDateTime_MouseDownEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpDateTime_MouseMoveEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	[ComVisible(false)]
-	[TypeLibType(((short) (16)))]
 	public delegate void _DfpDateTime_MouseUpEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	[Guid("DD55D139-EBF7-11D0-8810-0000C0E5948C")]
 	[TypeLibType(((short) (4096)))]

@@ -8,105 +8,90 @@ namespace EditLib
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_AdvanceEventHandler(short Direction, ref short AutoAdvance);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_ButtonHitEventHandler(ref short Button, ref short NewIndex);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_ChangeEventHandler();
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_ChangeModeEventHandler(ref short EditMode);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_ClickEventHandler(ref short Button);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_DblClickEventHandler(ref short Button);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_InvalidDataEventHandler(ref int NextWnd);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_KeyDownEventHandler(ref short KeyCode, ref short Shift);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_KeyPressEventHandler(ref short KeyAscii);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_KeyUpEventHandler(ref short KeyCode, short Shift);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_MouseDownEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_MouseMoveEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_MouseUpEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_OLECompleteDragEventHandler([In()] [Out()] ref int Effect);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_OLEDragDropEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, 
 			[In()] [Out()] ref int Effect, 
@@ -118,7 +103,6 @@ namespace EditLib
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_OLEDragOverEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, 
 			[In()] [Out()] ref int Effect, 
@@ -131,14 +115,12 @@ namespace EditLib
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_OLEGiveFeedbackEventHandler([In()] [Out()] ref int Effect, [In()] [Out()] ref bool DefaultCursors);
 	
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_OLESetDataEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, 
 			[In()] [Out()] ref short DataFormat);
@@ -146,7 +128,6 @@ namespace EditLib
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_OLEStartDragEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, 
 			[In()] [Out()] ref int AllowedEffects);
@@ -154,7 +135,6 @@ namespace EditLib
 	/// <summary>
 	/// Event source: _DfpLongInteger
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpLongInteger_UserErrorEventHandler(short ErrorCode, ref short AutoBeep);
 	
@@ -265,140 +245,120 @@ namespace EditLib
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_AdvanceEventHandler(short Direction, ref short AutoAdvance);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_ButtonHitEventHandler(ref short Button, ref short NewIndex);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_ChangeEventHandler();
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_ChangeModeEventHandler(ref short EditMode);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_ClickEventHandler(ref short Button);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_DblClickEventHandler(ref short Button);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_InvalidDataEventHandler(ref int NextWnd);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_KeyDownEventHandler(ref short KeyCode, ref short Shift);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_KeyPressEventHandler(ref short KeyAscii);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_KeyUpEventHandler(ref short KeyCode, short Shift);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_MouseDownEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_MouseMoveEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_MouseUpEventHandler(short Button, short Shift, [ComAliasName("stdole.OLE_XPOS_PIXELS")] int X, [ComAliasName("stdole.OLE_YPOS_PIXELS")] int Y);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_OLECompleteDragEventHandler([In()] [Out()] ref int Effect);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_OLEDragDropEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, [In()] [Out()] ref int Effect, [In()] [Out()] ref short Button, [In()] [Out()] ref short Shift, [In()] [Out()] ref float X, [In()] [Out()] ref float Y);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_OLEDragOverEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, [In()] [Out()] ref int Effect, [In()] [Out()] ref short Button, [In()] [Out()] ref short Shift, [In()] [Out()] ref float X, [In()] [Out()] ref float Y, [In()] [Out()] ref short State);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_OLEGiveFeedbackEventHandler([In()] [Out()] ref int Effect, [In()] [Out()] ref bool DefaultCursors);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_OLESetDataEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, [In()] [Out()] ref short DataFormat);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_OLEStartDragEventHandler([In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref fpDataObject Data, [In()] [Out()] ref int AllowedEffects);
 	
 	/// <summary>
 	/// Event source: _DfpMask
 	/// </summary>
-	[TypeLibType(((short)(16)))]
 	[ComVisible(false)]
 	public delegate void _DfpMask_UserErrorEventHandler(short ErrorCode, ref short AutoBeep);
 }

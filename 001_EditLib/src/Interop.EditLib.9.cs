@@ -13,7 +13,7 @@ namespace EditLib
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("EditLib._DfpDateTime\0\0")]
     
-    public class fpDateTimeClass : IfpDateTime, fpDateTime, _DfpDateTime_Event
+    public partial class fpDateTimeClass : IfpDateTime, fpDateTime, _DfpDateTime_Event
     {
         [DispId(-522)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FBindable)]
@@ -113,7 +113,7 @@ namespace EditLib
     [ComSourceInterfaces("EditLib._DfpDoubleSingle\0\0")]
 
 
-    public class fpDoubleSingleClass : IfpDoubleSingle, fpDoubleSingle, _DfpDoubleSingle_Event
+    public partial class fpDoubleSingleClass : IfpDoubleSingle, fpDoubleSingle, _DfpDoubleSingle_Event
     {
         [DispId(-522)]
         [TypeLibFunc(TypeLibFuncFlags.FBindable)]
@@ -145,7 +145,7 @@ namespace EditLib
     [ComSourceInterfaces("EditLib._DfpLongInteger\0\0")]
 
 
-    public class fpLongIntegerClass : IfpLongInteger, fpLongInteger, _DfpLongInteger_Event
+    public partial class fpLongIntegerClass : IfpLongInteger, fpLongInteger, _DfpLongInteger_Event
     {
         [DispId(-522)]
         [TypeLibFunc(TypeLibFuncFlags.FBindable)]
@@ -179,7 +179,7 @@ namespace EditLib
     [ComSourceInterfaces("EditLib._DfpMask\0\0")]
 
     
-    public class fpMaskClass : IfpMask, fpMask, _DfpMask_Event
+    public partial class fpMaskClass : IfpMask, fpMask, _DfpMask_Event
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(-522)]
         [TypeLibFunc(TypeLibFuncFlags.FBindable)]
@@ -207,7 +207,7 @@ namespace EditLib
     [ComSourceInterfaces("EditLib._DfpText\0\0")]
 
 
-    public class fpTextClass : IfpText, fpText, _DfpText_Event
+    public partial class fpTextClass : IfpText, fpText, _DfpText_Event
     {
         [DispId(-522)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FBindable)]

@@ -1591,7 +1591,7 @@ namespace EditLib
         /// </summary>
         public void Dispose()
         {
-            this.Finalize();
+            typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
             // Suppressing finalization after the direct call keeps that step from running a second
             // time for this instance.
             GC.SuppressFinalize(this);

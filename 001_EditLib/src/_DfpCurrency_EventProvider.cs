@@ -1452,7 +1452,7 @@ namespace EditLib
 		{
 			// Runs the finalization logic directly on dispose, without waiting for the garbage
 			// collector.
-			Finalize();
+			typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
 			// Keeps the garbage collector from running the finalizer again for this object after
 			// Dispose has already done that work.
 			GC.SuppressFinalize(this);

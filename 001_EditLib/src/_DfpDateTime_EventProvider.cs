@@ -1304,7 +1304,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 	/// </summary>
 	public void Dispose()
 	{
-		Finalize();
+		typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
 		System.GC.SuppressFinalize(this);
 	}
 }

@@ -2,6 +2,6 @@ namespace EditLib
 {
     using System.Runtime.InteropServices;
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _DfpDateTime_OLECompleteDragEventHandler([In, Out] ref int Effect);
 }

@@ -2,6 +2,5 @@ namespace EditLib
 {
     using System.Runtime.InteropServices;
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public delegate void _DfpDateTime_PopUpEventHandler(ref short Cancel);
 }

@@ -1659,7 +1659,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 	/// </summary>
 	public void Dispose()
 	{
-		Finalize();
+		typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
 		GC.SuppressFinalize(this);
 	}
 

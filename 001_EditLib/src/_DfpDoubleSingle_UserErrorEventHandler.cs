@@ -2,6 +2,6 @@ namespace EditLib
 {
     using System.Runtime.InteropServices;
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _DfpDoubleSingle_UserErrorEventHandler(short ErrorCode, ref short AutoBeep);
 }
