@@ -86,7 +86,7 @@ Public Class frmBackupRestore
         End With
     End Sub
 
-    Private Sub XceedZip1_ReplacingFile(ByVal sFilename As String, ByVal sComment As String, ByVal lSize As Integer, ByVal xAttributes As XceedZipLib.xcdFileAttributes, ByVal dtLastModified As Date, ByVal dtLastAccessed As Date, ByVal dtCreated As Date, ByVal sOrigFilename As String, ByVal lOrigSize As Integer, ByVal xOrigAttributes As XceedZipLib.xcdFileAttributes, ByVal dtOrigLastModified As Date, ByVal dtOrigLastAccessed As Date, ByVal dtOrigCreated As Date, ByRef bReplaceFile As Boolean)
+    Private Sub XceedZip1_ReplacingFile(ByVal sFilename As String, ByVal sComment As String, ByVal lSize As Integer, ByVal xAttributes As XceedZipLib.xcdFileAttributes, ByVal dtLastModified As Date, ByVal dtLastAccessed As Date, ByVal dtCreated As Date, ByVal sOrigFilename As String, ByVal lOrigSize As Integer, ByVal xOrigAttributes As XceedZipLib.xcdFileAttributes, ByVal dtOrigLastModified As Date, ByVal dtOrigLastAccessed As Date, ByVal dtOrigCreated As Date, ByRef bReplaceFile As Boolean) Handles XceedZip1.ReplacingFile
         bReplaceFile = True
     End Sub
 End Class
