@@ -17,5 +17,109 @@ namespace EditLib
 
 		[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime), DispId(107)]
 		void OLEDrag();
+		bool AllowNull { get; set; }
+		NoSpecialKeysConstants NoSpecialKeys { get; set; }
+		stdole.IFontDisp Font { get; set; }
+		bool AutoAdvance { get; set; }
+		bool AutoBeep { get; set; }
+		CaretConstants CaretInsert { get; set; }
+		CaretConstants CaretOverWrite { get; set; }
+		int CharPositionLeft { get; set; }
+		int CharPositionRight { get; set; }
+		int CurrentPosition { get; set; }
+		UserEntryConstants UserEntry { get; set; }
+		bool HideSelection { get; set; }
+		uint InvalidColor { get; set; }
+		InvalidOptionConstants InvalidOption { get; set; }
+		stdole.IPictureDisp MouseIcon { get; set; }
+		bool IsNull { get; }
+		bool IsValid { get; }
+		short MarginLeft { get; set; }
+		short MarginTop { get; set; }
+		short MarginRight { get; set; }
+		short MarginBottom { get; set; }
+		uint NullColor { get; set; }
+		OnFocusAlignHConstants OnFocusAlignH { get; set; }
+		OnFocusAlignVConstants OnFocusAlignV { get; set; }
+		bool OnFocusNoSelect { get; set; }
+		OnFocusPositionConstants OnFocusPosition { get; set; }
+		MousePointerConstants MousePointer { get; set; }
+		int SelLength { get; set; }
+		int SelStart { get; set; }
+		string SelText { get; set; }
+		ControlTypeConstants ControlType { get; set; }
+		bool AllowOverflow { get; set; }
+		bool BestFit { get; set; }
+		ClipModeConstants ClipMode { get; set; }
+		DataFormatConstants DataFormatEx { get; set; }
+		string PromptChar { get; set; }
+		bool PromptInclude { get; set; }
+		bool RequireFill { get; set; }
+		int hWnd { get; }
+		string UnFmtText { get; set; }
+		bool Redraw { get; set; }
+		string About { get; }
+		uint BorderGrayAreaColor { get; set; }
+		bool AllowModifiedFlag { get; set; }
+		bool NoPrefix { get; set; }
+		bool AutoTab { get; set; }
+		bool TabStop { get; set; }
+		AppearanceConstants Appearance { get; set; }
+		BorderDropShadowConstants BorderDropShadow { get; set; }
+		uint BorderDropShadowColor { get; set; }
+		short BorderDropShadowWidth { get; set; }
+		uint ThreeDFrameColor { get; set; }
+		bool ThreeDOnFocusInvert { get; set; }
+		string fpBoundVal { get; set; }
+		uint ButtonColor { get; set; }
+		bool AutoMenu { get; set; }
+		ButtonAlignConstants ButtonAlign { get; set; }
+		uint BackColor { get; set; }
+		string FontName { get; set; }
+		bool FontBold { get; set; }
+		bool FontItalic { get; set; }
+		bool FontStrikethru { get; set; }
+		bool FontUnderline { get; set; }
+		float FontSize { get; set; }
+		OLEDropModeConstants OLEDropMode { get; set; }
+		OLEDragModeConstants OLEDragMode { get; set; }
+		uint ForeColor { get; set; }
+		ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+		void set_MaskChar(short index, string pVal);
+		string get_MaskChar(short index);
+		string Mask { get; set; }
+		uint ThreeDInsideHighlightColor { get; set; }
+		uint ThreeDInsideShadowColor { get; set; }
+		short ThreeDInsideWidth { get; set; }
+		ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+		uint ThreeDOutsideHighlightColor { get; set; }
+		uint ThreeDOutsideShadowColor { get; set; }
+		short ThreeDOutsideWidth { get; set; }
+		short ThreeDFrameWidth { get; set; }
+		BorderStyleConstants BorderStyle { get; set; }
+		uint BorderColor { get; set; }
+		short BorderWidth { get; set; }
+		bool ButtonDisable { get; set; }
+		bool ButtonHide { get; set; }
+		bool Enabled { get; set; }
+		short ButtonIncrement { get; set; }
+		short ButtonIndex { get; set; }
+		short ButtonMin { get; set; }
+		short ButtonMax { get; set; }
+		ButtonStyleConstants ButtonStyle { get; set; }
+		short ButtonWidth { get; set; }
+		bool ButtonWrap { get; set; }
+		bool OnFocusInvert3D { get; set; }
+		bool OnFocusShadow { get; set; }
+		uint DropShadowColor { get; set; }
+		string Text { get; set; }
+		short DropShadowWidth { get; set; }
+		ThreeDTextConstants ThreeDText { get; set; }
+		uint ThreeDTextHighlightColor { get; set; }
+		uint ThreeDTextShadowColor { get; set; }
+		short ThreeDTextOffset { get; set; }
+		short Action { set; }
+		AlignTextHConstants AlignTextH { get; set; }
+		AlignTextVConstants AlignTextV { get; set; }
 	}
 }

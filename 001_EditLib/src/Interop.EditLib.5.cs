@@ -94,6 +94,88 @@ namespace EditLib {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void OLEDrag();
         #endregion
+        ValueConstants Value { get; set; }
+        BooleanModeConstants BooleanMode { get; set; }
+        ThreeDTextConstants ThreeDText { get; set; }
+        uint ThreeDTextHighlightColor { get; set; }
+        MousePointerConstants MousePointer { get; set; }
+        uint ThreeDTextShadowColor { get; set; }
+        short ThreeDTextOffset { get; set; }
+        bool Redraw { get; set; }
+        string About { get; }
+        uint BorderGrayAreaColor { get; set; }
+        int GroupValue { get; set; }
+        string ToggleGrayed { get; set; }
+        string TextGrayed { get; set; }
+        stdole.IPictureDisp PictureTrue { get; set; }
+        stdole.IFontDisp Font { get; set; }
+        stdole.IPictureDisp PictureFalse { get; set; }
+        stdole.IPictureDisp PictureGrayed { get; set; }
+        stdole.IPictureDisp PictureTrueDisabled { get; set; }
+        stdole.IPictureDisp PictureFalseDisabled { get; set; }
+        stdole.IPictureDisp PictureGrayedDisabled { get; set; }
+        stdole.IPictureDisp PictureTrueDown { get; set; }
+        stdole.IPictureDisp PictureFalseDown { get; set; }
+        stdole.IPictureDisp PictureGrayedDown { get; set; }
+        bool AllowMnemonic { get; set; }
+        uint BackColor { get; set; }
+        bool TabStop { get; set; }
+        uint ForeColor { get; set; }
+        string Text { get; set; }
+        bool ThreeDOnFocusInvert { get; set; }
+        string fpBoundVal { get; set; }
+        AppearanceConstants Appearance { get; set; }
+        BorderDropShadowConstants BorderDropShadow { get; set; }
+        uint BorderDropShadowColor { get; set; }
+        short BorderDropShadowWidth { get; set; }
+        uint ThreeDFrameColor { get; set; }
+        BooleanDataTypes BooleanDataType { get; set; }
+        string FontName { get; set; }
+        int hWnd { get; }
+        bool FontBold { get; set; }
+        bool FontItalic { get; set; }
+        bool FontStrikethru { get; set; }
+        bool FontUnderline { get; set; }
+        float FontSize { get; set; }
+        OLEBoolDropModeConstants OLEDropMode { get; set; }
+        ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        uint ThreeDInsideHighlightColor { get; set; }
+        uint ThreeDInsideShadowColor { get; set; }
+        short ThreeDInsideWidth { get; set; }
+        ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        uint ThreeDOutsideHighlightColor { get; set; }
+        uint ThreeDOutsideShadowColor { get; set; }
+        short ThreeDOutsideWidth { get; set; }
+        short ThreeDFrameWidth { get; set; }
+        BorderStyleConstants BorderStyle { get; set; }
+        string Caption { get; set; }
+        uint BorderColor { get; set; }
+        short BorderWidth { get; set; }
+        bool OnFocusInvert3D { get; set; }
+        bool OnFocusShadow { get; set; }
+        uint DropShadowColor { get; set; }
+        short DropShadowWidth { get; set; }
+        bool AutoToggle { get; set; }
+        BooleanStyleConstants BooleanStyle { get; set; }
+        string ToggleFalse { get; set; }
+        bool Enabled { get; set; }
+        string TextFalse { get; set; }
+        BooleanPictureConstants BooleanPicture { get; set; }
+        AlignPicHConstants AlignPictureH { get; set; }
+        AlignVConstants AlignPictureV { get; set; }
+        int GroupId { get; set; }
+        int GroupTag { get; set; }
+        GroupSelectConstants GroupSelect { get; set; }
+        short MarginLeft { get; set; }
+        short MarginTop { get; set; }
+        short MarginRight { get; set; }
+        stdole.IPictureDisp MouseIcon { get; set; }
+        short MarginBottom { get; set; }
+        bool MultiLine { get; set; }
+        AlignTextHConstants AlignTextH { get; set; }
+        AlignTextVConstants AlignTextV { get; set; }
+        string ToggleTrue { get; set; }
+        string TextTrue { get; set; }
     }
 
     /// <summary>
@@ -701,6 +783,114 @@ namespace EditLib {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void OLEDrag();
         #endregion
+        short MarginTop { get; set; }
+        MousePointerConstants MousePointer { get; set; }
+        short MarginRight { get; set; }
+        short MarginBottom { get; set; }
+        uint NullColor { get; set; }
+        OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        bool OnFocusNoSelect { get; set; }
+        OnFocusPositionConstants OnFocusPosition { get; set; }
+        int SelLength { get; set; }
+        int SelStart { get; set; }
+        stdole.IFontDisp Font { get; set; }
+        string SelText { get; set; }
+        ControlTypeConstants ControlType { get; set; }
+        bool ButtonDefaultAction { get; set; }
+        short CurrencyDecimalPlaces { get; set; }
+        CurrencyNegFormatConstants CurrencyNegFormat { get; set; }
+        CurrencyPlacementConstants CurrencyPlacement { get; set; }
+        string CurrencySymbol { get; set; }
+        string DecimalPoint { get; set; }
+        bool FixedPoint { get; set; }
+        LeadZeroConstants LeadZero { get; set; }
+        string MaxValue { get; set; }
+        bool TabStop { get; set; }
+        string MinValue { get; set; }
+        bool NegToggle { get; set; }
+        string Separator { get; set; }
+        string UnFmtText { get; set; }
+        bool UseSeparator { get; set; }
+        string Value { get; set; }
+        float IncInt { get; set; }
+        float IncDec { get; set; }
+        bool Redraw { get; set; }
+        string About { get; }
+        uint BorderGrayAreaColor { get; set; }
+        int hWnd { get; }
+        bool AllowModifiedFlag { get; set; }
+        bool ThreeDOnFocusInvert { get; set; }
+        uint ThreeDFrameColor { get; set; }
+        AppearanceConstants Appearance { get; set; }
+        BorderDropShadowConstants BorderDropShadow { get; set; }
+        uint BorderDropShadowColor { get; set; }
+        short BorderDropShadowWidth { get; set; }
+        uint BackColor { get; set; }
+        string fpBoundVal { get; set; }
+        uint ButtonColor { get; set; }
+        bool AutoMenu { get; set; }
+        ButtonAlignConstants ButtonAlign { get; set; }
+        string FontName { get; set; }
+        bool FontBold { get; set; }
+        bool FontItalic { get; set; }
+        bool FontStrikethru { get; set; }
+        bool FontUnderline { get; set; }
+        float FontSize { get; set; }
+        uint ForeColor { get; set; }
+        OLEDropModeConstants OLEDropMode { get; set; }
+        OLEDragModeConstants OLEDragMode { get; set; }
+        ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        uint ThreeDInsideHighlightColor { get; set; }
+        uint ThreeDInsideShadowColor { get; set; }
+        short ThreeDInsideWidth { get; set; }
+        ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        uint ThreeDOutsideHighlightColor { get; set; }
+        uint ThreeDOutsideShadowColor { get; set; }
+        short ThreeDOutsideWidth { get; set; }
+        short ThreeDFrameWidth { get; set; }
+        BorderStyleConstants BorderStyle { get; set; }
+        uint BorderColor { get; set; }
+        short BorderWidth { get; set; }
+        bool ButtonDisable { get; set; }
+        bool ButtonHide { get; set; }
+        short ButtonIncrement { get; set; }
+        short ButtonIndex { get; set; }
+        short ButtonMin { get; set; }
+        short ButtonMax { get; set; }
+        string Text { get; set; }
+        ButtonStyleConstants ButtonStyle { get; set; }
+        short ButtonWidth { get; set; }
+        bool ButtonWrap { get; set; }
+        bool OnFocusInvert3D { get; set; }
+        bool OnFocusShadow { get; set; }
+        uint DropShadowColor { get; set; }
+        short DropShadowWidth { get; set; }
+        ThreeDTextConstants ThreeDText { get; set; }
+        uint ThreeDTextHighlightColor { get; set; }
+        bool Enabled { get; set; }
+        uint ThreeDTextShadowColor { get; set; }
+        short ThreeDTextOffset { get; set; }
+        short Action { set; }
+        AlignTextHConstants AlignTextH { get; set; }
+        AlignTextVConstants AlignTextV { get; set; }
+        bool AllowNull { get; set; }
+        NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        bool AutoAdvance { get; set; }
+        bool AutoBeep { get; set; }
+        CaretConstants CaretInsert { get; set; }
+        CaretConstants CaretOverWrite { get; set; }
+        stdole.IPictureDisp MouseIcon { get; set; }
+        int CharPositionLeft { get; set; }
+        int CharPositionRight { get; set; }
+        int CurrentPosition { get; set; }
+        UserEntryConstants UserEntry { get; set; }
+        bool HideSelection { get; set; }
+        uint InvalidColor { get; set; }
+        InvalidOptionConstants InvalidOption { get; set; }
+        bool IsNull { get; }
+        bool IsValid { get; }
+        short MarginLeft { get; set; }
     }
 
     /// <summary>
@@ -898,6 +1088,138 @@ namespace EditLib {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void OLEDrag();
         #endregion
+        bool AutoBeep { get; set; }
+        CaretConstants CaretInsert { get; set; }
+        CaretConstants CaretOverWrite { get; set; }
+        MousePointerConstants MousePointer { get; set; }
+        int CharPositionLeft { get; set; }
+        int CharPositionRight { get; set; }
+        int CurrentPosition { get; set; }
+        UserEntryConstants UserEntry { get; set; }
+        bool HideSelection { get; set; }
+        uint InvalidColor { get; set; }
+        InvalidOptionConstants InvalidOption { get; set; }
+        bool IsNull { get; }
+        bool IsValid { get; }
+        short MarginLeft { get; set; }
+        short MarginTop { get; set; }
+        stdole.IFontDisp Font { get; set; }
+        short MarginRight { get; set; }
+        short MarginBottom { get; set; }
+        uint NullColor { get; set; }
+        OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        bool OnFocusNoSelect { get; set; }
+        OnFocusPositionConstants OnFocusPosition { get; set; }
+        int SelLength { get; set; }
+        int SelStart { get; set; }
+        string SelText { get; set; }
+        ControlTypeConstants ControlType { get; set; }
+        bool TabStop { get; set; }
+        bool ButtonDefaultAction { get; set; }
+        DateCalcMethodConstants DateCalcMethod { get; set; }
+        DateTimeFormatConstants DateTimeFormat { get; set; }
+        string UserDefinedFormat { get; set; }
+        string DateMax { get; set; }
+        string DateMin { get; set; }
+        string UnFmtText { get; set; }
+        string Value { get; set; }
+        string TimeMax { get; set; }
+        string TimeMin { get; set; }
+        string TimeString1159 { get; set; }
+        int hWnd { get; }
+        string TimeString2359 { get; set; }
+        string DateDefault { get; set; }
+        string TimeDefault { get; set; }
+        TimeStyleConstants TimeStyle { get; set; }
+        bool Redraw { get; set; }
+        string About { get; }
+        uint BorderGrayAreaColor { get; set; }
+        uint BackColor { get; set; }
+        string DateValue { get; set; }
+        string TimeValue { get; set; }
+        short Year { get; set; }
+        short Month { get; set; }
+        short Day { get; set; }
+        short Hour { get; set; }
+        short Min { get; set; }
+        short Sec { get; set; }
+        bool AllowModifiedFlag { get; set; }
+        bool ThreeDOnFocusInvert { get; set; }
+        uint ThreeDFrameColor { get; set; }
+        uint ForeColor { get; set; }
+        AppearanceConstants Appearance { get; set; }
+        BorderDropShadowConstants BorderDropShadow { get; set; }
+        uint BorderDropShadowColor { get; set; }
+        short BorderDropShadowWidth { get; set; }
+        PopUpTypeConstants PopUpType { get; set; }
+        short DateCalcY2KSplit { get; set; }
+        string fpBoundVal { get; set; }
+        CaretPositionConstants CaretPosition { get; set; }
+        short IncYear { get; set; }
+        short IncMonth { get; set; }
+        ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        short IncDay { get; set; }
+        short IncHour { get; set; }
+        short IncMinute { get; set; }
+        short IncSecond { get; set; }
+        uint ButtonColor { get; set; }
+        bool AutoMenu { get; set; }
+        short DayOfYear { get; }
+        short WeekOfYear { get; }
+        short WeekDay { get; }
+        short StartMonth { get; set; }
+        short FiscalYear { get; }
+        short FiscalQuarter { get; }
+        uint ThreeDInsideHighlightColor { get; set; }
+        ButtonAlignConstants ButtonAlign { get; set; }
+        BoundDataTypeConstants BoundDataType { get; set; }
+        OLEDropModeConstants OLEDropMode { get; set; }
+        OLEDragModeConstants OLEDragMode { get; set; }
+        string FontName { get; set; }
+        bool FontBold { get; set; }
+        bool FontItalic { get; set; }
+        bool FontStrikethru { get; set; }
+        bool FontUnderline { get; set; }
+        float FontSize { get; set; }
+        uint ThreeDInsideShadowColor { get; set; }
+        void set_LongDayName(short index, string pVal);
+        string get_LongDayName(short index);
+        short ThreeDInsideWidth { get; set; }
+        ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        uint ThreeDOutsideHighlightColor { get; set; }
+        string Text { get; set; }
+        uint ThreeDOutsideShadowColor { get; set; }
+        short ThreeDOutsideWidth { get; set; }
+        short ThreeDFrameWidth { get; set; }
+        BorderStyleConstants BorderStyle { get; set; }
+        uint BorderColor { get; set; }
+        short BorderWidth { get; set; }
+        bool ButtonDisable { get; set; }
+        bool ButtonHide { get; set; }
+        short ButtonIncrement { get; set; }
+        short ButtonIndex { get; set; }
+        short ButtonMin { get; set; }
+        bool Enabled { get; set; }
+        short ButtonMax { get; set; }
+        ButtonStyleConstants ButtonStyle { get; set; }
+        short ButtonWidth { get; set; }
+        bool ButtonWrap { get; set; }
+        bool OnFocusInvert3D { get; set; }
+        bool OnFocusShadow { get; set; }
+        uint DropShadowColor { get; set; }
+        short DropShadowWidth { get; set; }
+        ThreeDTextConstants ThreeDText { get; set; }
+        uint ThreeDTextHighlightColor { get; set; }
+        uint ThreeDTextShadowColor { get; set; }
+        stdole.IPictureDisp MouseIcon { get; set; }
+        short ThreeDTextOffset { get; set; }
+        short Action { set; }
+        AlignTextHConstants AlignTextH { get; set; }
+        AlignTextVConstants AlignTextV { get; set; }
+        bool AllowNull { get; set; }
+        NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        bool AutoAdvance { get; set; }
     }
 
     /// <summary>
@@ -937,5 +1259,111 @@ namespace EditLib {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void OLEDrag();
         #endregion
+        bool AllowNull { get; set; }
+        NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        bool AutoAdvance { get; set; }
+        bool AutoBeep { get; set; }
+        CaretConstants CaretInsert { get; set; }
+        CaretConstants CaretOverWrite { get; set; }
+        stdole.IPictureDisp MouseIcon { get; set; }
+        int CharPositionLeft { get; set; }
+        int CharPositionRight { get; set; }
+        int CurrentPosition { get; set; }
+        DblUserEntryConstants UserEntry { get; set; }
+        bool HideSelection { get; set; }
+        uint InvalidColor { get; set; }
+        InvalidOptionConstants InvalidOption { get; set; }
+        bool IsNull { get; }
+        bool IsValid { get; }
+        short MarginLeft { get; set; }
+        MousePointerConstants MousePointer { get; set; }
+        short MarginTop { get; set; }
+        short MarginRight { get; set; }
+        short MarginBottom { get; set; }
+        uint NullColor { get; set; }
+        OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        bool OnFocusNoSelect { get; set; }
+        OnFocusPositionConstants OnFocusPosition { get; set; }
+        int SelLength { get; set; }
+        int SelStart { get; set; }
+        string SelText { get; set; }
+        int hWnd { get; }
+        ControlTypeConstants ControlType { get; set; }
+        bool ButtonDefaultAction { get; set; }
+        short DecimalPlaces { get; set; }
+        string DecimalPoint { get; set; }
+        bool FixedPoint { get; set; }
+        LeadZeroConstants LeadZero { get; set; }
+        string MaxValue { get; set; }
+        stdole.IFontDisp Font { get; set; }
+        string MinValue { get; set; }
+        NegFormatConstants NegFormat { get; set; }
+        bool NegToggle { get; set; }
+        string Separator { get; set; }
+        string UnFmtText { get; set; }
+        bool UseSeparator { get; set; }
+        string Value { get; set; }
+        float IncInt { get; set; }
+        float IncDec { get; set; }
+        bool Redraw { get; set; }
+        string About { get; }
+        bool TabStop { get; set; }
+        uint BorderGrayAreaColor { get; set; }
+        bool AllowModifiedFlag { get; set; }
+        bool ThreeDOnFocusInvert { get; set; }
+        AppearanceConstants Appearance { get; set; }
+        BorderDropShadowConstants BorderDropShadow { get; set; }
+        uint BorderDropShadowColor { get; set; }
+        short BorderDropShadowWidth { get; set; }
+        uint ThreeDFrameColor { get; set; }
+        string fpBoundVal { get; set; }
+        uint ButtonColor { get; set; }
+        bool AutoMenu { get; set; }
+        uint BackColor { get; set; }
+        ButtonAlignConstants ButtonAlign { get; set; }
+        string FontName { get; set; }
+        bool FontBold { get; set; }
+        bool FontItalic { get; set; }
+        bool FontStrikethru { get; set; }
+        bool FontUnderline { get; set; }
+        float FontSize { get; set; }
+        OLEDropModeConstants OLEDropMode { get; set; }
+        OLEDragModeConstants OLEDragMode { get; set; }
+        uint ForeColor { get; set; }
+        ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        uint ThreeDInsideHighlightColor { get; set; }
+        uint ThreeDInsideShadowColor { get; set; }
+        short ThreeDInsideWidth { get; set; }
+        ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        uint ThreeDOutsideHighlightColor { get; set; }
+        uint ThreeDOutsideShadowColor { get; set; }
+        short ThreeDOutsideWidth { get; set; }
+        short ThreeDFrameWidth { get; set; }
+        BorderStyleConstants BorderStyle { get; set; }
+        uint BorderColor { get; set; }
+        short BorderWidth { get; set; }
+        bool ButtonDisable { get; set; }
+        bool ButtonHide { get; set; }
+        short ButtonIncrement { get; set; }
+        short ButtonIndex { get; set; }
+        string Text { get; set; }
+        short ButtonMin { get; set; }
+        short ButtonMax { get; set; }
+        ButtonStyleConstants ButtonStyle { get; set; }
+        short ButtonWidth { get; set; }
+        bool ButtonWrap { get; set; }
+        bool OnFocusInvert3D { get; set; }
+        bool OnFocusShadow { get; set; }
+        uint DropShadowColor { get; set; }
+        short DropShadowWidth { get; set; }
+        ThreeDTextConstants ThreeDText { get; set; }
+        bool Enabled { get; set; }
+        uint ThreeDTextHighlightColor { get; set; }
+        uint ThreeDTextShadowColor { get; set; }
+        short ThreeDTextOffset { get; set; }
+        short Action { set; }
+        AlignTextHConstants AlignTextH { get; set; }
+        AlignTextVConstants AlignTextV { get; set; }
     }
 }

@@ -326,6 +326,88 @@ namespace EditLib
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(80)]
         public virtual extern void OLEDrag();
+        public virtual extern ValueConstants Value { get; set; }
+        public virtual extern BooleanModeConstants BooleanMode { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern int GroupValue { get; set; }
+        public virtual extern string ToggleGrayed { get; set; }
+        public virtual extern string TextGrayed { get; set; }
+        public virtual extern stdole.IPictureDisp PictureTrue { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern stdole.IPictureDisp PictureFalse { get; set; }
+        public virtual extern stdole.IPictureDisp PictureGrayed { get; set; }
+        public virtual extern stdole.IPictureDisp PictureTrueDisabled { get; set; }
+        public virtual extern stdole.IPictureDisp PictureFalseDisabled { get; set; }
+        public virtual extern stdole.IPictureDisp PictureGrayedDisabled { get; set; }
+        public virtual extern stdole.IPictureDisp PictureTrueDown { get; set; }
+        public virtual extern stdole.IPictureDisp PictureFalseDown { get; set; }
+        public virtual extern stdole.IPictureDisp PictureGrayedDown { get; set; }
+        public virtual extern bool AllowMnemonic { get; set; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern BooleanDataTypes BooleanDataType { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern OLEBoolDropModeConstants OLEDropMode { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern string Caption { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern bool AutoToggle { get; set; }
+        public virtual extern BooleanStyleConstants BooleanStyle { get; set; }
+        public virtual extern string ToggleFalse { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern string TextFalse { get; set; }
+        public virtual extern BooleanPictureConstants BooleanPicture { get; set; }
+        public virtual extern AlignPicHConstants AlignPictureH { get; set; }
+        public virtual extern AlignVConstants AlignPictureV { get; set; }
+        public virtual extern int GroupId { get; set; }
+        public virtual extern int GroupTag { get; set; }
+        public virtual extern GroupSelectConstants GroupSelect { get; set; }
+        public virtual extern short MarginLeft { get; set; }
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern bool MultiLine { get; set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
+        public virtual extern string ToggleTrue { get; set; }
+        public virtual extern string TextTrue { get; set; }
     }
     
     [System.Runtime.InteropServices.ComImportAttribute()]
@@ -359,6 +441,114 @@ namespace EditLib
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(121)]
         public virtual extern void OLEDrag();
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern uint NullColor { get; set; }
+        public virtual extern OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        public virtual extern OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        public virtual extern bool OnFocusNoSelect { get; set; }
+        public virtual extern OnFocusPositionConstants OnFocusPosition { get; set; }
+        public virtual extern int SelLength { get; set; }
+        public virtual extern int SelStart { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern string SelText { get; set; }
+        public virtual extern ControlTypeConstants ControlType { get; set; }
+        public virtual extern bool ButtonDefaultAction { get; set; }
+        public virtual extern short CurrencyDecimalPlaces { get; set; }
+        public virtual extern CurrencyNegFormatConstants CurrencyNegFormat { get; set; }
+        public virtual extern CurrencyPlacementConstants CurrencyPlacement { get; set; }
+        public virtual extern string CurrencySymbol { get; set; }
+        public virtual extern string DecimalPoint { get; set; }
+        public virtual extern bool FixedPoint { get; set; }
+        public virtual extern LeadZeroConstants LeadZero { get; set; }
+        public virtual extern string MaxValue { get; set; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern string MinValue { get; set; }
+        public virtual extern bool NegToggle { get; set; }
+        public virtual extern string Separator { get; set; }
+        public virtual extern string UnFmtText { get; set; }
+        public virtual extern bool UseSeparator { get; set; }
+        public virtual extern string Value { get; set; }
+        public virtual extern float IncInt { get; set; }
+        public virtual extern float IncDec { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern bool AllowModifiedFlag { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern uint ButtonColor { get; set; }
+        public virtual extern bool AutoMenu { get; set; }
+        public virtual extern ButtonAlignConstants ButtonAlign { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern OLEDropModeConstants OLEDropMode { get; set; }
+        public virtual extern OLEDragModeConstants OLEDragMode { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool ButtonDisable { get; set; }
+        public virtual extern bool ButtonHide { get; set; }
+        public virtual extern short ButtonIncrement { get; set; }
+        public virtual extern short ButtonIndex { get; set; }
+        public virtual extern short ButtonMin { get; set; }
+        public virtual extern short ButtonMax { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern ButtonStyleConstants ButtonStyle { get; set; }
+        public virtual extern short ButtonWidth { get; set; }
+        public virtual extern bool ButtonWrap { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern short Action { set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
+        public virtual extern bool AllowNull { get; set; }
+        public virtual extern NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        public virtual extern bool AutoAdvance { get; set; }
+        public virtual extern bool AutoBeep { get; set; }
+        public virtual extern CaretConstants CaretInsert { get; set; }
+        public virtual extern CaretConstants CaretOverWrite { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern int CharPositionLeft { get; set; }
+        public virtual extern int CharPositionRight { get; set; }
+        public virtual extern int CurrentPosition { get; set; }
+        public virtual extern UserEntryConstants UserEntry { get; set; }
+        public virtual extern bool HideSelection { get; set; }
+        public virtual extern uint InvalidColor { get; set; }
+        public virtual extern InvalidOptionConstants InvalidOption { get; set; }
+        public virtual extern bool IsNull { get; }
+        public virtual extern bool IsValid { get; }
+        public virtual extern short MarginLeft { get; set; }
     }
     
     [System.Runtime.InteropServices.ComImportAttribute()]

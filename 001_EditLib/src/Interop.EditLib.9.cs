@@ -103,6 +103,138 @@ namespace EditLib
 
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(142)]
         public virtual extern void OLEDrag();
+        public virtual extern bool AutoBeep { get; set; }
+        public virtual extern CaretConstants CaretInsert { get; set; }
+        public virtual extern CaretConstants CaretOverWrite { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern int CharPositionLeft { get; set; }
+        public virtual extern int CharPositionRight { get; set; }
+        public virtual extern int CurrentPosition { get; set; }
+        public virtual extern UserEntryConstants UserEntry { get; set; }
+        public virtual extern bool HideSelection { get; set; }
+        public virtual extern uint InvalidColor { get; set; }
+        public virtual extern InvalidOptionConstants InvalidOption { get; set; }
+        public virtual extern bool IsNull { get; }
+        public virtual extern bool IsValid { get; }
+        public virtual extern short MarginLeft { get; set; }
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern uint NullColor { get; set; }
+        public virtual extern OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        public virtual extern OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        public virtual extern bool OnFocusNoSelect { get; set; }
+        public virtual extern OnFocusPositionConstants OnFocusPosition { get; set; }
+        public virtual extern int SelLength { get; set; }
+        public virtual extern int SelStart { get; set; }
+        public virtual extern string SelText { get; set; }
+        public virtual extern ControlTypeConstants ControlType { get; set; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern bool ButtonDefaultAction { get; set; }
+        public virtual extern DateCalcMethodConstants DateCalcMethod { get; set; }
+        public virtual extern DateTimeFormatConstants DateTimeFormat { get; set; }
+        public virtual extern string UserDefinedFormat { get; set; }
+        public virtual extern string DateMax { get; set; }
+        public virtual extern string DateMin { get; set; }
+        public virtual extern string UnFmtText { get; set; }
+        public virtual extern string Value { get; set; }
+        public virtual extern string TimeMax { get; set; }
+        public virtual extern string TimeMin { get; set; }
+        public virtual extern string TimeString1159 { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern string TimeString2359 { get; set; }
+        public virtual extern string DateDefault { get; set; }
+        public virtual extern string TimeDefault { get; set; }
+        public virtual extern TimeStyleConstants TimeStyle { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern string DateValue { get; set; }
+        public virtual extern string TimeValue { get; set; }
+        public virtual extern short Year { get; set; }
+        public virtual extern short Month { get; set; }
+        public virtual extern short Day { get; set; }
+        public virtual extern short Hour { get; set; }
+        public virtual extern short Min { get; set; }
+        public virtual extern short Sec { get; set; }
+        public virtual extern bool AllowModifiedFlag { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern PopUpTypeConstants PopUpType { get; set; }
+        public virtual extern short DateCalcY2KSplit { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern CaretPositionConstants CaretPosition { get; set; }
+        public virtual extern short IncYear { get; set; }
+        public virtual extern short IncMonth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern short IncDay { get; set; }
+        public virtual extern short IncHour { get; set; }
+        public virtual extern short IncMinute { get; set; }
+        public virtual extern short IncSecond { get; set; }
+        public virtual extern uint ButtonColor { get; set; }
+        public virtual extern bool AutoMenu { get; set; }
+        public virtual extern short DayOfYear { get; }
+        public virtual extern short WeekOfYear { get; }
+        public virtual extern short WeekDay { get; }
+        public virtual extern short StartMonth { get; set; }
+        public virtual extern short FiscalYear { get; }
+        public virtual extern short FiscalQuarter { get; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern ButtonAlignConstants ButtonAlign { get; set; }
+        public virtual extern BoundDataTypeConstants BoundDataType { get; set; }
+        public virtual extern OLEDropModeConstants OLEDropMode { get; set; }
+        public virtual extern OLEDragModeConstants OLEDragMode { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern void set_LongDayName(short index, string pVal);
+        public virtual extern string get_LongDayName(short index);
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool ButtonDisable { get; set; }
+        public virtual extern bool ButtonHide { get; set; }
+        public virtual extern short ButtonIncrement { get; set; }
+        public virtual extern short ButtonIndex { get; set; }
+        public virtual extern short ButtonMin { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern short ButtonMax { get; set; }
+        public virtual extern ButtonStyleConstants ButtonStyle { get; set; }
+        public virtual extern short ButtonWidth { get; set; }
+        public virtual extern bool ButtonWrap { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern short Action { set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
+        public virtual extern bool AllowNull { get; set; }
+        public virtual extern NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        public virtual extern bool AutoAdvance { get; set; }
     }
 
     [ComImport]
@@ -135,6 +267,112 @@ namespace EditLib
         [DispId(118)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void OLEDrag();
+        public virtual extern bool AllowNull { get; set; }
+        public virtual extern NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        public virtual extern bool AutoAdvance { get; set; }
+        public virtual extern bool AutoBeep { get; set; }
+        public virtual extern CaretConstants CaretInsert { get; set; }
+        public virtual extern CaretConstants CaretOverWrite { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern int CharPositionLeft { get; set; }
+        public virtual extern int CharPositionRight { get; set; }
+        public virtual extern int CurrentPosition { get; set; }
+        public virtual extern DblUserEntryConstants UserEntry { get; set; }
+        public virtual extern bool HideSelection { get; set; }
+        public virtual extern uint InvalidColor { get; set; }
+        public virtual extern InvalidOptionConstants InvalidOption { get; set; }
+        public virtual extern bool IsNull { get; }
+        public virtual extern bool IsValid { get; }
+        public virtual extern short MarginLeft { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern uint NullColor { get; set; }
+        public virtual extern OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        public virtual extern OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        public virtual extern bool OnFocusNoSelect { get; set; }
+        public virtual extern OnFocusPositionConstants OnFocusPosition { get; set; }
+        public virtual extern int SelLength { get; set; }
+        public virtual extern int SelStart { get; set; }
+        public virtual extern string SelText { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern ControlTypeConstants ControlType { get; set; }
+        public virtual extern bool ButtonDefaultAction { get; set; }
+        public virtual extern short DecimalPlaces { get; set; }
+        public virtual extern string DecimalPoint { get; set; }
+        public virtual extern bool FixedPoint { get; set; }
+        public virtual extern LeadZeroConstants LeadZero { get; set; }
+        public virtual extern string MaxValue { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern string MinValue { get; set; }
+        public virtual extern NegFormatConstants NegFormat { get; set; }
+        public virtual extern bool NegToggle { get; set; }
+        public virtual extern string Separator { get; set; }
+        public virtual extern string UnFmtText { get; set; }
+        public virtual extern bool UseSeparator { get; set; }
+        public virtual extern string Value { get; set; }
+        public virtual extern float IncInt { get; set; }
+        public virtual extern float IncDec { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern bool AllowModifiedFlag { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern uint ButtonColor { get; set; }
+        public virtual extern bool AutoMenu { get; set; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern ButtonAlignConstants ButtonAlign { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern OLEDropModeConstants OLEDropMode { get; set; }
+        public virtual extern OLEDragModeConstants OLEDragMode { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool ButtonDisable { get; set; }
+        public virtual extern bool ButtonHide { get; set; }
+        public virtual extern short ButtonIncrement { get; set; }
+        public virtual extern short ButtonIndex { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern short ButtonMin { get; set; }
+        public virtual extern short ButtonMax { get; set; }
+        public virtual extern ButtonStyleConstants ButtonStyle { get; set; }
+        public virtual extern short ButtonWidth { get; set; }
+        public virtual extern bool ButtonWrap { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern short Action { set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
     }
 
     [ComImport]
@@ -170,6 +408,107 @@ namespace EditLib
         [DispId(108)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void OLEDrag();
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool ButtonDisable { get; set; }
+        public virtual extern bool ButtonHide { get; set; }
+        public virtual extern short ButtonIncrement { get; set; }
+        public virtual extern short ButtonIndex { get; set; }
+        public virtual extern short ButtonMin { get; set; }
+        public virtual extern short ButtonMax { get; set; }
+        public virtual extern ButtonStyleConstants ButtonStyle { get; set; }
+        public virtual extern short ButtonWidth { get; set; }
+        public virtual extern bool ButtonWrap { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern short Action { set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
+        public virtual extern bool AllowNull { get; set; }
+        public virtual extern NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        public virtual extern bool AutoAdvance { get; set; }
+        public virtual extern bool AutoBeep { get; set; }
+        public virtual extern CaretConstants CaretInsert { get; set; }
+        public virtual extern CaretConstants CaretOverWrite { get; set; }
+        public virtual extern int CharPositionLeft { get; set; }
+        public virtual extern int CharPositionRight { get; set; }
+        public virtual extern int CurrentPosition { get; set; }
+        public virtual extern UserEntryConstants UserEntry { get; set; }
+        public virtual extern bool HideSelection { get; set; }
+        public virtual extern uint InvalidColor { get; set; }
+        public virtual extern InvalidOptionConstants InvalidOption { get; set; }
+        public virtual extern bool IsNull { get; }
+        public virtual extern bool IsValid { get; }
+        public virtual extern short MarginLeft { get; set; }
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern uint NullColor { get; set; }
+        public virtual extern OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        public virtual extern OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        public virtual extern bool OnFocusNoSelect { get; set; }
+        public virtual extern OnFocusPositionConstants OnFocusPosition { get; set; }
+        public virtual extern int SelLength { get; set; }
+        public virtual extern int SelStart { get; set; }
+        public virtual extern string SelText { get; set; }
+        public virtual extern ControlTypeConstants ControlType { get; set; }
+        public virtual extern bool ButtonDefaultAction { get; set; }
+        public virtual extern string MaxValue { get; set; }
+        public virtual extern string MinValue { get; set; }
+        public virtual extern NegFormatConstants NegFormat { get; set; }
+        public virtual extern bool NegToggle { get; set; }
+        public virtual extern string Separator { get; set; }
+        public virtual extern string UnFmtText { get; set; }
+        public virtual extern bool UseSeparator { get; set; }
+        public virtual extern string Value { get; set; }
+        public virtual extern int IncInt { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern bool AllowModifiedFlag { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern uint ButtonColor { get; set; }
+        public virtual extern bool AutoMenu { get; set; }
+        public virtual extern ButtonAlignConstants ButtonAlign { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern OLEDropModeConstants OLEDropMode { get; set; }
+        public virtual extern OLEDragModeConstants OLEDragMode { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
     }
 
     [ComImport]
@@ -197,6 +536,110 @@ namespace EditLib
 
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(107)]
         public virtual extern void OLEDrag();
+        public virtual extern bool AllowNull { get; set; }
+        public virtual extern NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern bool AutoAdvance { get; set; }
+        public virtual extern bool AutoBeep { get; set; }
+        public virtual extern CaretConstants CaretInsert { get; set; }
+        public virtual extern CaretConstants CaretOverWrite { get; set; }
+        public virtual extern int CharPositionLeft { get; set; }
+        public virtual extern int CharPositionRight { get; set; }
+        public virtual extern int CurrentPosition { get; set; }
+        public virtual extern UserEntryConstants UserEntry { get; set; }
+        public virtual extern bool HideSelection { get; set; }
+        public virtual extern uint InvalidColor { get; set; }
+        public virtual extern InvalidOptionConstants InvalidOption { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern bool IsNull { get; }
+        public virtual extern bool IsValid { get; }
+        public virtual extern short MarginLeft { get; set; }
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern uint NullColor { get; set; }
+        public virtual extern OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        public virtual extern OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        public virtual extern bool OnFocusNoSelect { get; set; }
+        public virtual extern OnFocusPositionConstants OnFocusPosition { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern int SelLength { get; set; }
+        public virtual extern int SelStart { get; set; }
+        public virtual extern string SelText { get; set; }
+        public virtual extern ControlTypeConstants ControlType { get; set; }
+        public virtual extern bool AllowOverflow { get; set; }
+        public virtual extern bool BestFit { get; set; }
+        public virtual extern ClipModeConstants ClipMode { get; set; }
+        public virtual extern DataFormatConstants DataFormatEx { get; set; }
+        public virtual extern string PromptChar { get; set; }
+        public virtual extern bool PromptInclude { get; set; }
+        public virtual extern bool RequireFill { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern string UnFmtText { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern bool AllowModifiedFlag { get; set; }
+        public virtual extern bool NoPrefix { get; set; }
+        public virtual extern bool AutoTab { get; set; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern uint ButtonColor { get; set; }
+        public virtual extern bool AutoMenu { get; set; }
+        public virtual extern ButtonAlignConstants ButtonAlign { get; set; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern OLEDropModeConstants OLEDropMode { get; set; }
+        public virtual extern OLEDragModeConstants OLEDragMode { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern void set_MaskChar(short index, string pVal);
+        public virtual extern string get_MaskChar(short index);
+        public virtual extern string Mask { get; set; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool ButtonDisable { get; set; }
+        public virtual extern bool ButtonHide { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern short ButtonIncrement { get; set; }
+        public virtual extern short ButtonIndex { get; set; }
+        public virtual extern short ButtonMin { get; set; }
+        public virtual extern short ButtonMax { get; set; }
+        public virtual extern ButtonStyleConstants ButtonStyle { get; set; }
+        public virtual extern short ButtonWidth { get; set; }
+        public virtual extern bool ButtonWrap { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern short Action { set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
     }
 
     [ComImport]
@@ -225,6 +668,106 @@ namespace EditLib
         [DispId(97)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void OLEDrag();
+        public virtual extern short MarginTop { get; set; }
+        public virtual extern MousePointerConstants MousePointer { get; set; }
+        public virtual extern short MarginRight { get; set; }
+        public virtual extern short MarginBottom { get; set; }
+        public virtual extern uint NullColor { get; set; }
+        public virtual extern OnFocusAlignHConstants OnFocusAlignH { get; set; }
+        public virtual extern OnFocusAlignVConstants OnFocusAlignV { get; set; }
+        public virtual extern bool OnFocusNoSelect { get; set; }
+        public virtual extern OnFocusPositionConstants OnFocusPosition { get; set; }
+        public virtual extern int SelLength { get; set; }
+        public virtual extern int SelStart { get; set; }
+        public virtual extern string SelText { get; set; }
+        public virtual extern stdole.IFontDisp Font { get; set; }
+        public virtual extern ControlTypeConstants ControlType { get; set; }
+        public virtual extern bool ButtonDefaultAction { get; set; }
+        public virtual extern AutoCaseConstants AutoCase { get; set; }
+        public virtual extern string CharValidationText { get; set; }
+        public virtual extern int MaxLength { get; set; }
+        public virtual extern bool MultiLine { get; set; }
+        public virtual extern string PasswordChar { get; set; }
+        public virtual extern float IncHoriz { get; set; }
+        public virtual extern bool Redraw { get; set; }
+        public virtual extern string About { get; }
+        public virtual extern uint BorderGrayAreaColor { get; set; }
+        public virtual extern bool TabStop { get; set; }
+        public virtual extern bool AllowModifiedFlag { get; set; }
+        public virtual extern bool NoPrefix { get; set; }
+        public virtual extern bool ScrollV { get; set; }
+        public virtual extern bool ThreeDOnFocusInvert { get; set; }
+        public virtual extern string fpBoundVal { get; set; }
+        public virtual extern AppearanceConstants Appearance { get; set; }
+        public virtual extern BorderDropShadowConstants BorderDropShadow { get; set; }
+        public virtual extern uint BorderDropShadowColor { get; set; }
+        public virtual extern short BorderDropShadowWidth { get; set; }
+        public virtual extern uint ThreeDFrameColor { get; set; }
+        public virtual extern int hWnd { get; }
+        public virtual extern uint ButtonColor { get; set; }
+        public virtual extern bool AutoMenu { get; set; }
+        public virtual extern ButtonAlignConstants ButtonAlign { get; set; }
+        public virtual extern string FontName { get; set; }
+        public virtual extern bool FontBold { get; set; }
+        public virtual extern bool FontItalic { get; set; }
+        public virtual extern uint BackColor { get; set; }
+        public virtual extern bool FontStrikethru { get; set; }
+        public virtual extern bool FontUnderline { get; set; }
+        public virtual extern float FontSize { get; set; }
+        public virtual extern OLEDropModeConstants OLEDropMode { get; set; }
+        public virtual extern OLEDragModeConstants OLEDragMode { get; set; }
+        public virtual extern uint ForeColor { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDInsideStyle { get; set; }
+        public virtual extern uint ThreeDInsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDInsideShadowColor { get; set; }
+        public virtual extern short ThreeDInsideWidth { get; set; }
+        public virtual extern ThreeDStylesConstants ThreeDOutsideStyle { get; set; }
+        public virtual extern uint ThreeDOutsideHighlightColor { get; set; }
+        public virtual extern uint ThreeDOutsideShadowColor { get; set; }
+        public virtual extern short ThreeDOutsideWidth { get; set; }
+        public virtual extern short ThreeDFrameWidth { get; set; }
+        public virtual extern BorderStyleConstants BorderStyle { get; set; }
+        public virtual extern uint BorderColor { get; set; }
+        public virtual extern short BorderWidth { get; set; }
+        public virtual extern bool ButtonDisable { get; set; }
+        public virtual extern bool ButtonHide { get; set; }
+        public virtual extern short ButtonIncrement { get; set; }
+        public virtual extern short ButtonIndex { get; set; }
+        public virtual extern short ButtonMin { get; set; }
+        public virtual extern short ButtonMax { get; set; }
+        public virtual extern string Text { get; set; }
+        public virtual extern ButtonStyleConstants ButtonStyle { get; set; }
+        public virtual extern short ButtonWidth { get; set; }
+        public virtual extern bool ButtonWrap { get; set; }
+        public virtual extern bool OnFocusInvert3D { get; set; }
+        public virtual extern bool OnFocusShadow { get; set; }
+        public virtual extern uint DropShadowColor { get; set; }
+        public virtual extern short DropShadowWidth { get; set; }
+        public virtual extern ThreeDTextConstants ThreeDText { get; set; }
+        public virtual extern uint ThreeDTextHighlightColor { get; set; }
+        public virtual extern uint ThreeDTextShadowColor { get; set; }
+        public virtual extern bool Enabled { get; set; }
+        public virtual extern short ThreeDTextOffset { get; set; }
+        public virtual extern short Action { set; }
+        public virtual extern AlignTextHConstants AlignTextH { get; set; }
+        public virtual extern AlignTextVConstants AlignTextV { get; set; }
+        public virtual extern bool AllowNull { get; set; }
+        public virtual extern NoSpecialKeysConstants NoSpecialKeys { get; set; }
+        public virtual extern bool AutoAdvance { get; set; }
+        public virtual extern bool AutoBeep { get; set; }
+        public virtual extern CaretConstants CaretInsert { get; set; }
+        public virtual extern CaretConstants CaretOverWrite { get; set; }
+        public virtual extern int CharPositionLeft { get; set; }
+        public virtual extern stdole.IPictureDisp MouseIcon { get; set; }
+        public virtual extern int CharPositionRight { get; set; }
+        public virtual extern int CurrentPosition { get; set; }
+        public virtual extern UserEntryConstants UserEntry { get; set; }
+        public virtual extern bool HideSelection { get; set; }
+        public virtual extern uint InvalidColor { get; set; }
+        public virtual extern InvalidOptionConstants InvalidOption { get; set; }
+        public virtual extern bool IsNull { get; }
+        public virtual extern bool IsValid { get; }
+        public virtual extern short MarginLeft { get; set; }
     }
 
 }

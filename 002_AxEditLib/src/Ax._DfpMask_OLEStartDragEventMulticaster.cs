@@ -5,6 +5,96 @@ namespace AxEditLib
     using Microsoft.Win32;
     using EditLib;
     
+    public class _DfpMask_OLEDragOverEvent
+    {
+        public EditLib.fpDataObject data;
+        public int effect;
+        public short button;
+        public short shift;
+        public float x;
+        public float y;
+        public short state;
+
+        public _DfpMask_OLEDragOverEvent(EditLib.fpDataObject data, int effect, short button, short shift, float x, float y, short state)
+        {
+            this.data = data;
+            this.effect = effect;
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+            this.state = state;
+        }
+    }
+
+    public class _DfpMask_OLEDragDropEvent
+    {
+        public EditLib.fpDataObject data;
+        public int effect;
+        public short button;
+        public short shift;
+        public float x;
+        public float y;
+
+        public _DfpMask_OLEDragDropEvent(EditLib.fpDataObject data, int effect, short button, short shift, float x, float y)
+        {
+            this.data = data;
+            this.effect = effect;
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
+    public class _DfpMask_MouseUpEvent
+    {
+        public short button;
+        public short shift;
+        public int x;
+        public int y;
+
+        public _DfpMask_MouseUpEvent(short button, short shift, int x, int y)
+        {
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
+    public class _DfpMask_MouseMoveEvent
+    {
+        public short button;
+        public short shift;
+        public int x;
+        public int y;
+
+        public _DfpMask_MouseMoveEvent(short button, short shift, int x, int y)
+        {
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
+    public class _DfpMask_MouseDownEvent
+    {
+        public short button;
+        public short shift;
+        public int x;
+        public int y;
+
+        public _DfpMask_MouseDownEvent(short button, short shift, int x, int y)
+        {
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
     public class AxfpMaskEventMulticaster : EditLib._DfpMask
     {
         AxfpMask parent;

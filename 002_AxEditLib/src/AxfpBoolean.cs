@@ -12,7 +12,7 @@ namespace AxEditLib
     [DefaultProperty("Value")]
     [DefaultEvent("Advance")]
     [DesignTimeVisible(true)]
-    public class AxfpBoolean : System.Windows.Forms.AxHost
+    public class AxfpBoolean : AxHost
     {
 
         private EditLib.IfpBoolean ocx;

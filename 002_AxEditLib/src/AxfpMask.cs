@@ -101,7 +101,7 @@ namespace AxEditLib
             {
                 if ((ocx != null) && PropsValid())
                 {
-                    return ((System.Drawing.Font)(System.Windows.Forms.AxHost.GetFontFromIFont(ocx.Font)));
+                    return ((System.Drawing.Font)(AxHost.GetFontFromIFont(ocx.Font)));
                 } return base.Font;
             }
             set
@@ -109,7 +109,7 @@ namespace AxEditLib
                 base.Font = value;
                 if (ocx != null)
                 {
-                    ocx.Font = ((stdole.IFontDisp)(System.Windows.Forms.AxHost.GetIFontFromFont(value)));
+                    ocx.Font = ((stdole.IFontDisp)(AxHost.GetIFontFromFont(value)));
                 }
             }
         }
@@ -126,7 +126,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((Image)(System.Windows.Forms.AxHost.GetPictureFromIPicture(ocx.MouseIcon)));
+                return ((Image)(AxHost.GetPictureFromIPicture(ocx.MouseIcon)));
             }
             set
             {
@@ -134,7 +134,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.MouseIcon = ((stdole.IPictureDisp)(System.Windows.Forms.AxHost.GetIPictureFromPicture(value)));
+                ocx.MouseIcon = ((stdole.IPictureDisp)(AxHost.GetIPictureFromPicture(value)));
             }
         }
 
@@ -214,7 +214,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlBackColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.BackColor);
+                return AxHost.GetColorFromOleColor(ocx.BackColor);
             }
             set
             {
@@ -222,7 +222,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlBackColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.BackColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.BackColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -238,7 +238,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlForeColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ForeColor);
+                return AxHost.GetColorFromOleColor(ocx.ForeColor);
             }
             set
             {
@@ -246,7 +246,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlForeColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ForeColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ForeColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -285,7 +285,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDInsideHighlightColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDInsideHighlightColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDInsideHighlightColor);
             }
             set
             {
@@ -293,7 +293,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDInsideHighlightColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDInsideHighlightColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDInsideHighlightColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -309,7 +309,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDInsideShadowColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDInsideShadowColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDInsideShadowColor);
             }
             set
             {
@@ -317,7 +317,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDInsideShadowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDInsideShadowColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDInsideShadowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -379,7 +379,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDOutsideHighlightColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDOutsideHighlightColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDOutsideHighlightColor);
             }
             set
             {
@@ -387,7 +387,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDOutsideHighlightColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDOutsideHighlightColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDOutsideHighlightColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -403,7 +403,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDOutsideShadowColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDOutsideShadowColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDOutsideShadowColor);
             }
             set
             {
@@ -411,7 +411,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDOutsideShadowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDOutsideShadowColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDOutsideShadowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -496,7 +496,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.BorderColor);
+                return AxHost.GetColorFromOleColor(ocx.BorderColor);
             }
             set
             {
@@ -504,7 +504,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.BorderColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.BorderColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -796,7 +796,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("DropShadowColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.DropShadowColor);
+                return AxHost.GetColorFromOleColor(ocx.DropShadowColor);
             }
             set
             {
@@ -804,7 +804,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("DropShadowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.DropShadowColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.DropShadowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -866,7 +866,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDTextHighlightColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDTextHighlightColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDTextHighlightColor);
             }
             set
             {
@@ -874,7 +874,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDTextHighlightColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDTextHighlightColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDTextHighlightColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -890,7 +890,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDTextShadowColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDTextShadowColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDTextShadowColor);
             }
             set
             {
@@ -898,7 +898,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDTextShadowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDTextShadowColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDTextShadowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -1251,7 +1251,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("InvalidColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.InvalidColor);
+                return AxHost.GetColorFromOleColor(ocx.InvalidColor);
             }
             set
             {
@@ -1259,7 +1259,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("InvalidColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.InvalidColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.InvalidColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -1420,7 +1420,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("NullColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.NullColor);
+                return AxHost.GetColorFromOleColor(ocx.NullColor);
             }
             set
             {
@@ -1428,7 +1428,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("NullColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.NullColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.NullColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -1850,7 +1850,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderGrayAreaColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.BorderGrayAreaColor);
+                return AxHost.GetColorFromOleColor(ocx.BorderGrayAreaColor);
             }
             set
             {
@@ -1858,7 +1858,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderGrayAreaColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.BorderGrayAreaColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.BorderGrayAreaColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -1989,7 +1989,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderDropShadowColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.BorderDropShadowColor);
+                return AxHost.GetColorFromOleColor(ocx.BorderDropShadowColor);
             }
             set
             {
@@ -1997,7 +1997,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderDropShadowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.BorderDropShadowColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.BorderDropShadowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2036,7 +2036,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDFrameColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ThreeDFrameColor);
+                return AxHost.GetColorFromOleColor(ocx.ThreeDFrameColor);
             }
             set
             {
@@ -2044,7 +2044,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ThreeDFrameColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ThreeDFrameColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ThreeDFrameColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2106,7 +2106,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColor", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(ocx.ButtonColor);
+                return AxHost.GetColorFromOleColor(ocx.ButtonColor);
             }
             set
             {
@@ -2114,7 +2114,7 @@ namespace AxEditLib
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.ButtonColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
+                ocx.ButtonColor = AxHost.GetOleColorFromColor(value);
             }
         }
 

@@ -2,6 +2,96 @@ using System;
 
 namespace AxEditLib
 {
+    public class _DfpText_OLEDragOverEvent
+    {
+        public EditLib.fpDataObject data;
+        public int effect;
+        public short button;
+        public short shift;
+        public float x;
+        public float y;
+        public short state;
+
+        public _DfpText_OLEDragOverEvent(EditLib.fpDataObject data, int effect, short button, short shift, float x, float y, short state)
+        {
+            this.data = data;
+            this.effect = effect;
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+            this.state = state;
+        }
+    }
+
+    public class _DfpText_OLEDragDropEvent
+    {
+        public EditLib.fpDataObject data;
+        public int effect;
+        public short button;
+        public short shift;
+        public float x;
+        public float y;
+
+        public _DfpText_OLEDragDropEvent(EditLib.fpDataObject data, int effect, short button, short shift, float x, float y)
+        {
+            this.data = data;
+            this.effect = effect;
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
+    public class _DfpText_MouseUpEvent
+    {
+        public short button;
+        public short shift;
+        public int x;
+        public int y;
+
+        public _DfpText_MouseUpEvent(short button, short shift, int x, int y)
+        {
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
+    public class _DfpText_MouseMoveEvent
+    {
+        public short button;
+        public short shift;
+        public int x;
+        public int y;
+
+        public _DfpText_MouseMoveEvent(short button, short shift, int x, int y)
+        {
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
+    public class _DfpText_MouseDownEvent
+    {
+        public short button;
+        public short shift;
+        public int x;
+        public int y;
+
+        public _DfpText_MouseDownEvent(short button, short shift, int x, int y)
+        {
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+    }
+
     public class AxfpTextEventMulticaster : EditLib._DfpText
     {
         public AxfpTextEventMulticaster(AxfpText parent)

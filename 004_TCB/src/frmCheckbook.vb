@@ -504,7 +504,7 @@ Public Class frmCheckbook
 
 
     Private Sub mnuAddModifyAccts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAddModifyAccts.Click
-        If strRegInfo = "NOT YET REGISTERED!!! Visit www.obterel.com to complete the registration process." Then
+        If strRegInfo = "NOT YET REGISTERED!!! Visit www.registration.example to complete the registration process." Then
             MessageBox.Show("You cannot modify this information until the software is registered.")
             Exit Sub
         End If

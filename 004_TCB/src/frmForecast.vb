@@ -173,7 +173,7 @@ Partial Public Class frmForecast
                             Case 2  ' Biweekly.
                                 oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Day, 14, oDS.Rows(lngEvent)("DueDate"))
                             Case 3  ' Semimonthly.
-                                If (Day(CDate(oDS.Rows(lngEvent)("DueDate"))) = 1) Then
+                                If (Microsoft.VisualBasic.Day(CDate(oDS.Rows(lngEvent)("DueDate"))) = 1) Then
                                     oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Day, 14, oDS.Rows(lngEvent)("DueDate"))
                                 Else
                                     ' Adding a month and taking off 14 days moves the 15th to the
@@ -229,7 +229,7 @@ Partial Public Class frmForecast
                             Case 2  ' Biweekly.
                                 oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Day, 14, oDS.Rows(lngEvent).Item("DueDate"))
                             Case 3  ' Semimonthly.
-                                If (Day(CDate(oDS.Rows(lngEvent).Item("DueDate"))) = 1) Then
+                                If (Microsoft.VisualBasic.Day(CDate(oDS.Rows(lngEvent).Item("DueDate"))) = 1) Then
                                     oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Day, 14, oDS.Rows(lngEvent).Item("DueDate"))
                                 Else
                                     oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Day, -14, DateAdd(DateInterval.Month, 1, oDS.Rows(lngEvent).Item("DueDate")))

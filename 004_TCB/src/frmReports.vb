@@ -338,7 +338,7 @@ Public Class frmReports
                                     ' A due date on the 1st moves to the 15th. Any other day moves
                                     ' back 14 days and forward one month, for example the 15th
                                     ' becomes the 1st of next month and the 20th becomes the 6th.
-                                    If Day(d1) = 1 Then d1 = DateAdd(DateInterval.Day, 14, d1) Else d1 = DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Day, -14, d1))
+                                    If Microsoft.VisualBasic.Day(d1) = 1 Then d1 = DateAdd(DateInterval.Day, 14, d1) Else d1 = DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Day, -14, d1))
                                 Else
                                     If objOccurs = 1 Then
                                         d1 = DateAdd(DateInterval.Day, 7, d1)

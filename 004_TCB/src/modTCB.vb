@@ -8,7 +8,7 @@ Module modTCB
 
     Public Function JustDate(ByVal dteDate As Date) As String
         'Returns Date without Time portion
-        Return CStr(Year(dteDate)) & "/" & CStr(Month(dteDate)) & "/" & CStr(Day(dteDate))
+        Return CStr(Year(dteDate)) & "/" & CStr(Month(dteDate)) & "/" & CStr(Microsoft.VisualBasic.Day(dteDate))
     End Function
 
     Public Function StripZeros(ByVal strText As String) As String
