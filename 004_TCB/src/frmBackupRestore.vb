@@ -28,8 +28,7 @@ Public Class frmBackupRestore
     Private Sub btnBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackup.Click
         With dlgFolder
             .Description = "Where do you want to save your files?"
-            .ShowDialog()
-            If .SelectedPath = "" Then Exit Sub
+            If .ShowDialog() <> DialogResult.OK Or .SelectedPath = "" Then Exit Sub
             With XceedZip1
                 .License("XCEED-ZIP-LICENSE-PLACEHOLDER")
                 .UseTempFile = False
@@ -64,8 +63,7 @@ Public Class frmBackupRestore
     Private Sub btnRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
         With dlgFolder
             .Description = "Where is the backed-up copy of your data?"
-            .ShowDialog()
-            If .SelectedPath = "" Then Exit Sub
+            If .ShowDialog() <> DialogResult.OK Or .SelectedPath = "" Then Exit Sub
             With XceedZip1
                 Try
                     .ZipFilename = dlgFolder.SelectedPath & IIf(dlgFolder.SelectedPath.ToString.EndsWith("\"), "", "\") & "TCB-Backup.zip"
