@@ -5,10 +5,11 @@ Public Class BackupTests
     ' Clicks button on Backup Restore with folder chosen in the folder dialog, which closes with result.
     Private Shared Function Run(ByVal button As String, ByVal folder As String, Optional ByVal result As DialogResult = DialogResult.OK) As List(Of String)
         Using m As New frm_Main
-            Return RegistrationTests.Through(m.btnHelp, Sub(f)
-                                                            CType(f, frmBackupRestore).dlgFolder.SelectedPath = folder
-                                                            CType(f.Controls(button), Button).PerformClick()
-                                                        End Sub, Reply(result))
+            Return RegistrationTests.Through(m.btnHelp,
+                Sub(f)
+                    CType(f, frmBackupRestore).dlgFolder.SelectedPath = folder
+                    CType(f.Controls(button), Button).PerformClick()
+                End Sub, Reply(result))
         End Using
     End Function
 
@@ -16,10 +17,10 @@ Public Class BackupTests
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "tcb-bk-" & Guid.NewGuid.ToString("N"))).FullName
     End Function
 
-    ' A backup of the current tcb.mdb in folder, as Backup writes it.
-    Private Shared Sub ZipDatabase(ByVal folder As String)
-        Using z As New ZipArchive(File.Create(Path.Combine(folder, "TCB-Backup.zip")), ZipArchiveMode.Create), s As Stream = z.CreateEntry("tcb.mdb").Open()
-            s.Write(File.ReadAllBytes(strDataPath.TrimEnd("\"c) & "/tcb.mdb"), 0, CInt(New FileInfo(strDataPath.TrimEnd("\"c) & "/tcb.mdb").Length))
+    ' A backup of tcb.mdb in data folder d, made in folder as Backup makes it.
+    Private Shared Sub ZipDatabase(ByVal d As String, ByVal folder As String)
+        Using z As New ZipArchive(File.Create(Path.Combine(folder, "TCB-Backup.zip")), ZipArchiveMode.Create), s As Stream = z.CreateEntry("tcb.mdb").Open(), db As Stream = File.OpenRead(Path.Combine(d, "tcb.mdb"))
+            db.CopyTo(s)
         End Using
     End Sub
 
@@ -40,10 +41,9 @@ Public Class BackupTests
     End Sub
 
     <Fact> Public Sub Restore_ReplacesDatabaseWithBackedUpCopy()
-        NewDataFolder()
-        Dim bk As String = NewFolder()
+        Dim d As String = NewDataFolder(), bk As String = NewFolder()
         Query("insert into accts (accttype, acctname) values ('C', 'Saved')")
-        ZipDatabase(bk)
+        ZipDatabase(d, bk)
         Query("update accts set acctname = 'Changed'")
         Assert.Equal({"Data restored." & vbLf & vbLf & "For best results, you should now close the application and then come back in."}, Run("btnRestore", bk))
         Assert.Equal("Saved", Names())
@@ -58,9 +58,8 @@ Public Class BackupTests
 
     ' A folder chosen before in the same visit is not used when the folder dialog is cancelled.
     <Fact> Public Sub BackupAndRestore_DoNothingWhenFolderDialogIsCancelled()
-        NewDataFolder()
-        Dim bk As String = NewFolder()
-        ZipDatabase(bk)
+        Dim d As String = NewDataFolder(), bk As String = NewFolder()
+        ZipDatabase(d, bk)
         Query("insert into accts (accttype, acctname) values ('C', 'Kept')")
         Assert.Empty(Run("btnRestore", bk, DialogResult.Cancel))
         Assert.Equal("Kept", Names())

@@ -2,17 +2,18 @@
 ' from the command line, see HostMain): its buttons are clicked as the user would.
 Public Class RegistrationTests
     ' Clicks button, and runs steps on the dialog that it opens once that shows (closing it if still
-    ' open); answers then go to the dialogs that the steps open. The dialog is disposed here, as its
-    ' finalizer would fail once its owner's fonts are gone. Returns the message-box texts.
+    ' open); answers then go to the dialogs that the steps open. The dialog is disposed here: left to
+    ' Mono's finalizer, an undisposed dialog crashed the runner. Returns the message-box texts.
     Friend Shared Function Through(ByVal button As Button, ByVal steps As Action(Of Form), ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim dialog As Form = Nothing
-        Dim first As Action(Of Form) = Sub(f)
-                                           dialog = f
-                                           f.BeginInvoke(Sub()
-                                                             steps(f)
-                                                             If f.Visible Then f.Close()
-                                                         End Sub)
-                                       End Sub
+        Dim first As Action(Of Form) =
+            Sub(f)
+                dialog = f
+                f.BeginInvoke(Sub()
+                                  steps(f)
+                                  If f.Visible Then f.Close()
+                              End Sub)
+            End Sub
         Try
             Return Answering(Sub() Raise(button, "OnClick", EventArgs.Empty), {first}.Concat(answers).ToArray)
         Finally
@@ -24,12 +25,13 @@ Public Class RegistrationTests
         NewDataFolder()
         Dim stays As Boolean
         Using m As New frm_Main
-            Dim texts As List(Of String) = Through(m.btnRegister, Sub(f)
-                                                                       Dim r As frmRegister = CType(f, frmRegister)
-                                                                       r.txtName.Text = "Ann" : r.txtEmail.Text = "ann@example.com" : r.txtCode.Text = "12345"
-                                                                       r.btnOK.PerformClick()
-                                                                       stays = r.Visible
-                                                                   End Sub)
+            Dim texts As List(Of String) = Through(m.btnRegister,
+                Sub(f)
+                    Dim r As frmRegister = CType(f, frmRegister)
+                    r.txtName.Text = "Ann" : r.txtEmail.Text = "ann@example.com" : r.txtCode.Text = "12345"
+                    r.btnOK.PerformClick()
+                    stays = r.Visible
+                End Sub)
             Assert.Equal({"The registration code is not valid for this e-mail address."}, texts)
             Assert.True(stays)
             Assert.Equal(Unregistered, strRegInfo)
@@ -41,13 +43,14 @@ Public Class RegistrationTests
     <Fact> Public Sub Register_WithAddressLackingAtOrDot_IsRefused()
         NewDataFolder()
         Using m As New frm_Main
-            Dim texts As List(Of String) = Through(m.btnRegister, Sub(f)
-                                                                       Dim r As frmRegister = CType(f, frmRegister)
-                                                                       For Each a As String In {"ann.example.com", "ann@example"}
-                                                                           r.txtEmail.Text = a : r.txtCode.Text = "12345"
-                                                                           r.btnOK.PerformClick()
-                                                                       Next
-                                                                   End Sub)
+            Dim texts As List(Of String) = Through(m.btnRegister,
+                Sub(f)
+                    Dim r As frmRegister = CType(f, frmRegister)
+                    For Each a As String In {"ann.example.com", "ann@example"}
+                        r.txtEmail.Text = a : r.txtCode.Text = "12345"
+                        r.btnOK.PerformClick()
+                    Next
+                End Sub)
             Assert.Equal(Enumerable.Repeat("Please enter a valid e-mail address.", 2), texts)
         End Using
         Assert.Equal(0L, Query("select count(*) from accts").Rows(0)(0))
@@ -58,18 +61,19 @@ Public Class RegistrationTests
     <Fact> Public Sub Security_StoresEqualEntriesAndRefusesDifferentOnes()
         NewDataFolder()
         Query("insert into accts (accttype, acctnum) values ('@', 'none')")
-        Dim stays As Boolean, closes As Boolean, before As Object = Nothing
+        Dim stays, closes As Boolean, before As Object = Nothing
         Using m As New frm_Main
-            Dim texts As List(Of String) = Through(m.btnSecurity, Sub(f)
-                                                                       Dim p As frmSetPassword = CType(f, frmSetPassword)
-                                                                       p.txtPassword.Text = "secret" : p.txtPassword2.Text = "Secret"
-                                                                       p.btnOK.PerformClick()
-                                                                       stays = p.Visible
-                                                                       before = Query("select acctphone from accts").Rows(0)(0)
-                                                                       p.txtPassword2.Text = "secret"
-                                                                       p.btnOK.PerformClick()
-                                                                       closes = Not p.Visible
-                                                                   End Sub)
+            Dim texts As List(Of String) = Through(m.btnSecurity,
+                Sub(f)
+                    Dim p As frmSetPassword = CType(f, frmSetPassword)
+                    p.txtPassword.Text = "secret" : p.txtPassword2.Text = "Secret"
+                    p.btnOK.PerformClick()
+                    stays = p.Visible
+                    before = Query("select acctphone from accts").Rows(0)(0)
+                    p.txtPassword2.Text = "secret"
+                    p.btnOK.PerformClick()
+                    closes = Not p.Visible
+                End Sub)
             Assert.Equal({"Password not entered exactly the same in both fields."}, texts)
         End Using
         Assert.True(stays And closes)
