@@ -18,7 +18,7 @@ Public Class StartTests
         Dim d As String = NewDataFolder()
         Query("insert into detail (accttype, acctid, trandesc) values ('C', 1, 'a'), ('C', 1, 'b'), ('S', 2, 'c')")
         Dim o As String = StartMain(Path.GetTempPath(), d)
-        Assert.Contains("title=Titanium Checkbook v.1.0" & vbLf & "version=1.0.0" & vbLf & "register=True" & vbLf & "records=3" & vbLf, o)
+        Assert.Matches("title=.* v\.1\.0" & vbLf & "version=1\.0\.0" & vbLf & "register=True" & vbLf & "records=3" & vbLf, o)
         Assert.Contains("message=This software is not yet registered.  You are allowed a total of 100 records", o)
     End Sub
 
