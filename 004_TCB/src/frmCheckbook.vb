@@ -623,7 +623,6 @@ Public Class frmCheckbook
         Try
             Spread1.Left = 0
             Spread1.Top = ToolBar1.Height + cboAccounts.Height + 1
-            System.Windows.Forms.Application.DoEvents()
             Spread1.Width = ClientSize.Width
             Spread1.Height = ClientSize.Height - Spread1.Top
 
