@@ -623,6 +623,7 @@ Public Class frmCheckbook
         Try
             Spread1.Left = 0
             Spread1.Top = ToolBar1.Height + cboAccounts.Height + 1
+            ' No DoEvents here: under Mono it takes in stale resize events and undoes F5's size.
             Spread1.Width = ClientSize.Width
             Spread1.Height = ClientSize.Height - Spread1.Top
 

@@ -53,11 +53,10 @@ Public Class RegisterTests
         Return CType(f.Spread1.Controls(0), DataGridView)
     End Function
 
-    Private Shared Function Amount(ByVal box As TextBox, ByVal text As String) As TextBox
+    Private Shared Sub Amount(ByVal box As TextBox, ByVal text As String)
         box.Text = text
         Raise(box, "OnLeave", EventArgs.Empty)
-        Return box
-    End Function
+    End Sub
 
     <Fact>
     Public Sub OpenListsEntriesOfTheSampleAccount()
