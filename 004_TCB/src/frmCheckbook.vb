@@ -730,8 +730,8 @@ Public Class frmCheckbook
                 ' An event is due when DueDate is today or earlier, FinalDate is today or later,
                 ' and LastOccur is before DueDate, counted in calendar days. Each run posts at
                 ' most one period per event, so several missed periods need several runs.
-                If DateDiff(DateInterval.Day, CType(dtTable.Rows(i).Item("DueDate"), Date), Now()) >= 0 And _
-                    DateDiff(DateInterval.Day, CType(dtTable.Rows(i).Item("FinalDate"), Date), Now()) <= 0 And _
+                If DateDiff(DateInterval.Day, CType(dtTable.Rows(i).Item("DueDate"), Date), Today) >= 0 And _
+                    DateDiff(DateInterval.Day, CType(dtTable.Rows(i).Item("FinalDate"), Date), Today) <= 0 And _
                     DateDiff(DateInterval.Day, CType(dtTable.Rows(i).Item("LastOccur"), Date), CType(dtTable.Rows(i).Item("DueDate"), Date)) > 0 Then
 
                     If MessageBox.Show("An event is found to be due to be processed. The detail of this item is listed below:" & _

@@ -74,8 +74,8 @@ Public Class frmDeposit
             ' The account ID comes from the form's Tag; Val turns an empty or non-numeric Tag into
             ' 0.
             .Parameters.AddWithValue("@acctid", Val(Me.Tag))
-            ' The padded ID is stored as tranid, while eventid below takes the numeric value of
-            ' the raw text, so an ID with no leading digits gives an eventid of 0.
+            ' The padded ID is stored as tranid; eventid below is the event being posted
+            ' (txtTranID.Tag), 0 for a plain deposit.
             .Parameters.AddWithValue("@tranid", PadZeros(txtTranID.Text))
             .Parameters.AddWithValue("@trandate", txtTranDate.Value.Date)
             ' Account type "R" records a payment or balance entry; every other type records a
@@ -86,7 +86,7 @@ Public Class frmDeposit
             ' "1,234.50" would give 1.
             .Parameters.AddWithValue("@tranamt", Val(StripCommas(txtTranAmt.Text)))
             .Parameters.AddWithValue("@tranmemo", txtTranMemo.Text)
-            .Parameters.AddWithValue("@eventid", Val(txtTranID.Text))
+            .Parameters.AddWithValue("@eventid", Val(txtTranID.Tag))
             ' execute the query
             Try
                 ' A failed insert is only shown in a message box; the code below still clears the

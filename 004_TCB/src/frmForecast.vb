@@ -185,12 +185,12 @@ Partial Public Class frmForecast
                                 oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Month, 1, oDS.Rows(lngEvent)("DueDate"))
                             Case 5  ' Every 2 months.
                                 oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Month, 2, oDS.Rows(lngEvent)("DueDate"))
-                            Case 6  ' Annually.
-                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Year, 1, oDS.Rows(lngEvent)("DueDate"))
-                            Case 7  ' Every 2 years.
-                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Year, 2, oDS.Rows(lngEvent)("DueDate"))
-                            Case 8  ' Every 4 years.
-                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Year, 4, oDS.Rows(lngEvent)("DueDate"))
+                            Case 6  ' Quarterly.
+                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Quarter, 1, oDS.Rows(lngEvent)("DueDate"))
+                            Case 7  ' Semiannually.
+                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Quarter, 2, oDS.Rows(lngEvent)("DueDate"))
+                            Case 8  ' Annually.
+                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Quarter, 4, oDS.Rows(lngEvent)("DueDate"))
                             Case 9  ' One-time occurence.
                                 ' A one-time event stays at its past date, so it never matches a
                                 ' row.
@@ -238,12 +238,12 @@ Partial Public Class frmForecast
                                 oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Month, 1, oDS.Rows(lngEvent).Item("DueDate"))
                             Case 5  ' Every 2 months.
                                 oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Month, 2, oDS.Rows(lngEvent).Item("DueDate"))
-                            Case 6  ' Annually.
-                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Year, 1, oDS.Rows(lngEvent).Item("DueDate"))
-                            Case 7  ' Every 2 years.
-                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Year, 2, oDS.Rows(lngEvent).Item("DueDate"))
-                            Case 8  ' Every 4 years.
-                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Year, 4, oDS.Rows(lngEvent).Item("DueDate"))
+                            Case 6  ' Quarterly.
+                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Quarter, 1, oDS.Rows(lngEvent).Item("DueDate"))
+                            Case 7  ' Semiannually.
+                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Quarter, 2, oDS.Rows(lngEvent).Item("DueDate"))
+                            Case 8  ' Annually.
+                                oDS.Rows(lngEvent)("DueDate") = DateAdd(DateInterval.Quarter, 4, oDS.Rows(lngEvent).Item("DueDate"))
                         End Select
                     End If
                 Next
