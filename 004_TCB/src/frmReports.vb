@@ -314,13 +314,13 @@ Public Class frmReports
             ' The bound is inclusive, so 30 scans 31 days, today through today+30. An empty or
             ' non-numeric entry gives Val = 0, which scans today only.
             For intCounter2 = 0 To Val(txtDays.Value)
-                d2 = DateAdd("d", intCounter2, Now)
+                d2 = DateAdd("d", intCounter2, Today)
                 For intCounter = 0 To rsReportData.Rows.Count - 1
                     If rsReportData.Rows(intCounter).Item("EventType") = "E" Then
                         If IsDate(rsReportData.Rows(intCounter).Item("DueDate")) = True Then
                             d1 = CDate(rsReportData.Rows(intCounter).Item("DueDate"))
-                            ' A day difference of 0 means the same calendar day, so the time part
-                            ' of Now does not matter.
+                            ' Both dates are midnights, so a day difference of 0 means the same
+                            ' calendar day.
                             If DateDiff(DateInterval.Day, d1, d2) = 0 Then
                                 .Row = .DataRowCnt + 1
                                 .Col = 1 : .Text = CStr(d1)

@@ -122,6 +122,20 @@ Public Class EventsTests
         f.Close()
     End Sub
 
+    ' The main window (in a process of its own) opens the Events, Forecast and Reports screens.
+    <Fact>
+    Public Sub MainWindowOpensTheScreens()
+        Dim dir As String = NewDataFolder()
+        Acct("Main")
+        AddEvent("E", "RENT", 4, Today, 500)
+        For Each b As String In {"Events", "Forecast", "Reports"}
+            Dim p = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" btn{2}", GetType(HostMain).Assembly.Location, dir, b)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim out As String = p.StandardOutput.ReadToEnd
+            p.WaitForExit()
+            Assert.Contains("opened=frm" & b & vbLf & "visible=True", out.Replace(vbCr, ""))
+        Next
+    End Sub
+
     ' Save refuses each missing field in turn with its message, focusing that field.
     <Fact>
     Public Sub SaveRefusesEachMissingField()
