@@ -62,7 +62,7 @@ Public Class ForecastTests
         NewDataFolder()
         Acct("Main")
         Dim lastMonth15 As Date = New Date(Today.Year, Today.Month, 15).AddMonths(-1)
-        Dim due() As Date = {Today.AddDays(-3), Today.AddDays(-20), lastMonth15, Today.AddDays(5), Today.AddDays(-70), Today.AddDays(-100), Today.AddDays(30), Today.AddDays(-400), Today.AddDays(50), Today.AddDays(-1)}
+        Dim due() As Date = {Today.AddDays(-3), Today.AddDays(-20), lastMonth15, Today.AddDays(5), Today.AddDays(-70), Today.AddDays(-100), Today.AddDays(-200), Today.AddDays(-400), Today.AddDays(50), Today.AddDays(-1)}
         Dim final() As Object = {Nothing, Nothing, Nothing, Today.AddDays(5).AddMonths(2), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing}
         For i As Integer = 0 To 9
             AddEvent("E", "E" & i, Math.Min(i + 1, 9), due(i), i + 1, final:=final(i))

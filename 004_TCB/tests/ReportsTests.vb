@@ -14,7 +14,7 @@ Public Class ReportsTests
         AddEvent("E", "GAS", 1, Today, 40)
         AddEvent("E", "FOOD", 4, Today.AddDays(31), 7, remind:=False)
         AddEvent("I", "PAY", 4, Today, 1500)
-        Entry(1, 11, M0.AddMonths(-2).AddDays(3), "Landlord", -100, 1)
+        Entry(1, 11, M0.AddMonths(-2), "Landlord", -100, 1)
         Entry(2, 12, M0.AddMonths(-2).AddDays(5), "Gas Co", -40, 2)
         Entry(1, 13, M0.AddMonths(-1), "Gas Co", -45, 2)
         Entry(1, 14, M0, "Landlord", -100, 1)
@@ -47,17 +47,16 @@ Public Class ReportsTests
         Return rows
     End Function
 
-    Private Shared Function Row(ByVal d As Date, ByVal id As String, ByVal payee As String, ByVal amount As String, ByVal ev As String) As String
-        Return String.Join("|", CStr(d), id, payee, amount, ev, "memo")
-    End Function
+    ' The rows of the four entries that the expense report keeps, in date order.
+    Private Shared ReadOnly Kept() As String = {"11|Landlord|100.00|RENT", "12|Gas Co|40.00|GAS", "13|Gas Co|45.00|GAS", "14|Landlord|100.00|RENT"}.
+        Zip({M0.AddMonths(-2), M0.AddMonths(-2).AddDays(5), M0.AddMonths(-1), M0}, Function(r, d) CStr(d) & "|" & r & "|memo").ToArray
 
     ' Job 5: the expense report lists the ticked accounts' entries of the ticked events in the range,
     ' by date, as spent, with a subtotal per month and a grand total.
     <Fact>
     Public Sub ExpenseReportWithMonthSubtotals()
         Seed()
-        Dim a = Row(M0.AddMonths(-2).AddDays(3), "11", "Landlord", "100.00", "RENT"), b = Row(M0.AddMonths(-2).AddDays(5), "12", "Gas Co", "40.00", "GAS")
-        Dim c = Row(M0.AddMonths(-1), "13", "Gas Co", "45.00", "GAS"), d = Row(M0, "14", "Landlord", "100.00", "RENT")
+        Dim a = Kept(0), b = Kept(1), c = Kept(2), d = Kept(3)
         Assert.Equal({a, b, "|||140.00", c, "|||45.00", d, "|||100.00", "", "|||285.00"}, Expenses(Sub(f) f.chkSubTotals.Checked = True))
     End Sub
 
@@ -69,11 +68,10 @@ Public Class ReportsTests
         Dim f = Report(Function(r) r.mnuExpenseReport)
         Assert.Equal({"FOOD Co (FOOD)", "GAS Co (GAS)", "RENT Co (RENT)"}, f.cboEvents.Items.Cast(Of String).Select(Function(s) s.TrimEnd("0123456789".ToCharArray).Trim))
         f.cboAccounts.SetItemChecked(0, True)
-        Assert.Equal({"You haven't chosen any accounts and/or events for this report yet."}, Answering(Sub() f.btnOK.PerformClick()))
+        Assert.Equal({"You haven't chosen any accounts and/or events for this report yet."}, Answering(Sub() f.btnOK.PerformClick(), Sub(x) x.Close()))
         Assert.True(f.grpExpense.Visible)
         f.Close()
-        Dim a = Row(M0.AddMonths(-2).AddDays(3), "11", "Landlord", "100.00", "RENT"), b = Row(M0.AddMonths(-2).AddDays(5), "12", "Gas Co", "40.00", "GAS")
-        Dim c = Row(M0.AddMonths(-1), "13", "Gas Co", "45.00", "GAS"), d = Row(M0, "14", "Landlord", "100.00", "RENT")
+        Dim a = Kept(0), b = Kept(1), c = Kept(2), d = Kept(3)
         Assert.Equal({b, c, "|||85.00", a, d, "|||200.00", "", "|||285.00"}, Expenses(Sub(r)
                                                                                              r.optSortEventDate.Checked = True
                                                                                              r.chkSubTotals.Checked = True
