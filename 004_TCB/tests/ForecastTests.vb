@@ -38,7 +38,7 @@ Public Class ForecastTests
         s.Col = 4
         Assert.Equal(Color.Crimson, s.ForeColor)
         Assert.Equal(365, s.MaxRows)
-        Assert.Equal(CStr(Today.AddDays(364)), Sheet(s)(364))
+        Assert.Equal(CStr(Today.AddDays(364)), Sheet(s)(364).Split("|"c)(0))
 
         Dim expected As New List(Of String), bal As Double = 1000, pay As Date = Today, rent As Date = Today.AddDays(10)
         For Each d As Date In Enumerable.Range(0, 365).Select(Function(k) Today.AddDays(k))
