@@ -16,17 +16,10 @@ Public MustInherit Class BookTests
         Query("insert into detail (accttype, acctid, tranid, trandate, trandesc, tranamt, tranmemo, eventid, reconciled) values (?, ?, ?, ?, ?, ?, 'memo', ?, ?)", type, acctId, PadZeros(CStr(tranId)), d, desc, amount, eventId, reconciled)
     End Sub
 
-    Protected Shared Sub Pump(ByVal f As Form)
-        For i As Integer = 1 To 3
-            f.Refresh()
-            Application.DoEvents()
-        Next
-    End Sub
-
     ' Shows the form and lets it set itself up while the answers take the dialogs it opens.
     Protected Shared Function Shown(ByVal f As Form, ParamArray answers() As Action(Of Form)) As List(Of String)
         f.Show()
-        Return Answering(Sub() Pump(f), answers)
+        Return Answering(AddressOf Pump, answers)
     End Function
 
     ' An answer that saves the deposit or check form opened for a due event, once it has set itself up.
@@ -34,18 +27,6 @@ Public MustInherit Class BookTests
                                                             f.Refresh()
                                                             CType(f.Controls.Find("btnSave", True)(0), Button).PerformClick()
                                                         End Sub
-
-    ' What the printer stand-in prints while the action runs.
-    Protected Shared Function Printed(ByVal action As Action) As String
-        Dim o As TextWriter = Console.Out, w As New StringWriter
-        Console.SetOut(w)
-        Try
-            action()
-        Finally
-            Console.SetOut(o)
-        End Try
-        Return w.ToString
-    End Function
 
     ' The sheet's rows (hidden ones left out when told), each its cells from column 1 joined by "|".
     Protected Shared Function Sheet(ByVal s As AxvaSpread, Optional ByVal shownOnly As Boolean = False) As List(Of String)
@@ -129,10 +110,7 @@ Public Class EventsTests
         Acct("Main")
         AddEvent("E", "RENT", 4, Today, 500)
         For Each b As String In {"Events", "Forecast", "Reports"}
-            Dim p = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" btn{2}", GetType(HostMain).Assembly.Location, dir, b)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim out As String = p.StandardOutput.ReadToEnd
-            p.WaitForExit()
-            Assert.Contains("opened=frm" & b & vbLf & "visible=True", out.Replace(vbCr, ""))
+            Assert.Contains("opened=frm" & b & vbLf & "visible=True", StartMain(dir, dir, "btn" & b).Replace(vbCr, ""))
         Next
     End Sub
 

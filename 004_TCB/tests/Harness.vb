@@ -73,6 +73,36 @@ Public Module Harness
         Return Sub(f) f.DialogResult = result
     End Function
 
+    ' Runs HostMain in workDir with the given arguments; returns what it printed.
+    Public Function StartMain(ByVal workDir As String, ParamArray args() As String) As String
+        Dim si As New Diagnostics.ProcessStartInfo("mono", String.Join(" ", {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TCB.Tests.exe")}.Concat(args).Select(Function(a) """" & a & """"))) With {.WorkingDirectory = workDir, .UseShellExecute = False, .RedirectStandardOutput = True}
+        si.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(si)
+            Dim o = p.StandardOutput.ReadToEndAsync()
+            If Not p.WaitForExit(60000) Then p.Kill()
+            Return o.Result
+        End Using
+    End Function
+
+    ' Lets the shown forms handle their messages (frmCheckbook sets itself up when first painted).
+    Public Sub Pump()
+        For i As Integer = 1 To 10
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' What the printer stand-in prints to standard output while action runs.
+    Public Function Printed(ByVal action As Action) As String
+        Dim o As TextWriter = Console.Out, w As New StringWriter
+        Console.SetOut(w)
+        Try
+            action()
+        Finally
+            Console.SetOut(o)
+        End Try
+        Return w.ToString
+    End Function
+
     ' Raises a control's protected event method (OnLeave, say), as the user's action would.
     Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
         target.GetType.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType}, Nothing).Invoke(target, New Object() {e})

@@ -20,12 +20,12 @@ Public Class ImportTests
         Dim d As String = NewDataFolder()
         Dim w As String = OldInstall("accts1.tcb", "1001|First Bank|1 Main St|Town|555-1234", "events.tcb", "Payment|Power Co|POWER|Monthly|1|5/1/2020|45.5|4/1/2020",
                                      "Cbook1.tcb", "1|101|1/15/2020|Power bill||45.50||POWER|May")
-        Dim o As String = StartTests.StartMain(w, d)
+        Dim o As String = StartMain(w, d)
         Assert.Matches("message=It is determined that you have a previously installed version of .*  At this time a utility will be run to import that data into this version.", o)
         Assert.Equal("C|1001|First Bank;Z||", Rows("select accttype, acctnum, acctname from accts"))
         Assert.Equal("1|POWER|4", Rows("select acctid, eventabbr, occurs from events"))
         Assert.Equal("C|1|0000000101|-45.5|1|True|True", Rows("select accttype, acctid, tranid, tranamt, eventid, reconciled, archived from detail"))
-        Assert.DoesNotContain("previously installed", StartTests.StartMain(w, d))
+        Assert.DoesNotContain("previously installed", StartMain(w, d))
         Assert.Equal(2L, Query("select count(*) from accts").Rows(0)(0))
     End Sub
 

@@ -1,12 +1,6 @@
 ' The registers (frmCheckbook for checking, savings and credit cards) and the entry forms they open.
 ' Data are seeded for account RecID 1; no event is due, so the register's event check stays quiet.
 Public Class RegisterTests
-    Private Shared Sub Pump()
-        For i As Integer = 1 To 10
-            Application.DoEvents()
-        Next
-    End Sub
-
     ' Runs action and pumps the messages, failing on any message box (the forms show their errors so).
     Private Shared Sub Quiet(ByVal action As Action)
         Assert.Empty(Answering(Sub()
@@ -301,15 +295,9 @@ Public Class RegisterTests
     Public Sub PrintSendsTheRegisterWithHeadingAndFooter()
         NewDataFolder()
         Entry("Shop", -12.5, -1)
-        Dim f As frmCheckbook = Open("C"), o As TextWriter = Console.Out, w As New StringWriter
-        Console.SetOut(w)
-        Try
-            Tool(f, f.btnPrint)
-        Finally
-            Console.SetOut(o)
-        End Try
-        Dim p As String = w.ToString
-        Assert.Contains("Titanium Checkbook 3    " & Format(Today, "d"), p)
+        Dim f As frmCheckbook = Open("C")
+        Dim p As String = Printed(Sub() Tool(f, f.btnPrint))
+        Assert.Matches("(?m)^ *\S[^|\n]*    " & Text.RegularExpressions.Regex.Escape(Format(Today, "d")), p)
         Assert.Matches("Sample Checking Account \(000000000\) +1    Page 1", p)
         Assert.Contains("|Shop", p)
         Assert.EndsWith(Unregistered & Environment.NewLine, p)

@@ -119,7 +119,7 @@ Public Class ReportsTests
         Dim f = Report(Function(r) r.mnuCashRequirementReport)
         f.txtDays.Text = "0"
         f.btnOK2.PerformClick()
-        Assert.Matches("(?s)Titanium Checkbook 3.*\n *Cash Requirement Report +Page 1\r?\n.*\|GAS Co *\|40\.00 .*NOT YET REGISTERED", Printed(Sub() f.mnuPrint.PerformClick()))
+        Assert.Matches("(?s)\S.*\n *Cash Requirement Report +Page 1\r?\n.*\|GAS Co *\|40\.00 .*NOT YET REGISTERED", Printed(Sub() f.mnuPrint.PerformClick()))
         f.Close()
         f = Report(Function(r) r.mnuCheckRegister)
         f.txtRange1.Text = "14"

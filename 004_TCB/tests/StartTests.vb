@@ -1,19 +1,6 @@
-Imports System.Diagnostics
-
 ' Starts of the main window (HostMain in a child process): the data folder, the backup renamed
 ' into place, the unregistered state and a bad registration row.
 Public Class StartTests
-    ' Runs HostMain in workDir with the given arguments; returns what it printed.
-    Friend Shared Function StartMain(ByVal workDir As String, ParamArray args() As String) As String
-        Dim si As New ProcessStartInfo("mono", String.Join(" ", {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TCB.Tests.exe")}.Concat(args).Select(Function(a) """" & a & """"))) With {.WorkingDirectory = workDir, .UseShellExecute = False, .RedirectStandardOutput = True}
-        si.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using p As Process = Process.Start(si)
-            Dim o = p.StandardOutput.ReadToEndAsync()
-            If Not p.WaitForExit(60000) Then p.Kill()
-            Return o.Result
-        End Using
-    End Function
-
     <Fact> Public Sub Start_OnFolderArgument_ShowsVersionAndUnregisteredState()
         Dim d As String = NewDataFolder()
         Query("insert into detail (accttype, acctid, trandesc) values ('C', 1, 'a'), ('C', 1, 'b'), ('S', 2, 'c')")
