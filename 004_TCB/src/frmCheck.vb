@@ -42,6 +42,7 @@ Public Class frmCheck
         Dim Command As New OleDb.OleDbCommand
         Command.Connection = Conn
         Conn.Open()
+        Try
 
         Command.CommandText = "insert into detail (accttype, acctid, tranid, trandate, trandesc, tranamt, tranmemo, eventid) values ("
         Command.CommandText += "'" & strAcctType & "', "
@@ -58,7 +59,9 @@ Public Class frmCheck
         Command.CommandText = Command.CommandText & IIf(cboEvents.SelectedIndex = 0, 0, Val(Strings.Right(cboEvents.Text, 20))) & ")"
         Command.ExecuteNonQuery()
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
         Command = Nothing
         Conn = Nothing
@@ -158,7 +161,9 @@ Public Class frmCheck
 
     Private Sub txtTranAmt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTranAmt.KeyPress
 
-        If e.KeyChar = Chr(Keys.Enter) Then cboEvents.Focus()
+        If e.KeyChar = Chr(Keys.Enter) Then
+            If Not cboEvents.Focus() Then txtTranMemo.Focus()
+        End If
 
     End Sub
 
