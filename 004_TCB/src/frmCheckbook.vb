@@ -582,7 +582,7 @@ Public Class frmCheckbook
 
         ' Only reconciled entries dated before one calendar month ago are archived, counting the
         ' time of day.
-        ocmd.CommandText = "update detail set archived=true where reconciled and trandate<#" & CType(DateAdd(DateInterval.Month, -1, Now()), String) & "# and accttype=? and acctid=?"
+        ocmd.CommandText = "update detail set archived=true where reconciled and trandate<#" & JetDate(DateAdd(DateInterval.Month, -1, Now())) & "# and accttype=? and acctid=?"
         ocmd.Parameters.AddWithValue("?", strAcctType & "")
         ocmd.Parameters.AddWithValue("?", Val(Trim(VB.Right(cboAccounts.Text, 20))))
         ocmd.ExecuteNonQuery()
@@ -776,7 +776,7 @@ Public Class frmCheckbook
                                 ocmd.Parameters.AddWithValue("?", dtTable.Rows(i).Item("RecID"))
                                 ' LastOccur takes the posted DueDate before DueDate moves forward.
                                 ' The event then stays quiet until the new due date arrives.
-                                ocmd.CommandText = "update events set lastoccur=#" & dtTable.Rows(i).Item("DueDate") & "# where recid=?"
+                                ocmd.CommandText = "update events set lastoccur=#" & JetDate(CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
                                 Try
                                     ocmd.ExecuteNonQuery()
                                 Catch myerror1 As Exception
@@ -787,13 +787,13 @@ Public Class frmCheckbook
                                 Select Case dtTable.Rows(i).Item("Occurs")
                                     Case 1
                                         'weekly
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Day, 7, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Day, 7, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                     Case 2
                                         'bi-weekly
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Day, 14, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Day, 14, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                     Case 5
                                         'bi-monthly
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Month, 2, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Month, 2, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                     ' Due on the 1st, the next date is the 15th. Otherwise add a
                                     ' month and subtract 14 days, so the 15th becomes the 1st of
                                     ' the next month. Other start days drift from this pair, for
@@ -801,9 +801,9 @@ Public Class frmCheckbook
                                     Case 3
                                         'semi-monthly
                                         If Microsoft.VisualBasic.Day(CType(dtTable.Rows(i).Item("DueDate"), Date)) = 1 Then
-                                            ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Day, 14, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                            ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Day, 14, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                         Else
-                                            ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Day, -14, DateAdd(DateInterval.Month, 1, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
+                                            ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Day, -14, DateAdd(DateInterval.Month, 1, CType(dtTable.Rows(i).Item("DueDate"), Date)))) & "# where recid=?"
                                         End If
 
                                     ' DateAdd clamps to the end of shorter months. A monthly event
@@ -811,16 +811,16 @@ Public Class frmCheckbook
                                     ' afterwards.
                                     Case 4
                                         'monthly
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Month, 1, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Month, 1, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                     Case 6
                                         'quarterly
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Quarter, 1, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Quarter, 1, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                     Case 7
                                         'semi-annually
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Quarter, 2, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Quarter, 2, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
                                     Case 8
                                         'annually
-                                        ocmd.CommandText = "update events set duedate=#" & DateAdd(DateInterval.Quarter, 4, CType(dtTable.Rows(i).Item("DueDate"), Date)) & "# where recid=?"
+                                        ocmd.CommandText = "update events set duedate=#" & JetDate(DateAdd(DateInterval.Quarter, 4, CType(dtTable.Rows(i).Item("DueDate"), Date))) & "# where recid=?"
 
                                 End Select
                                 ' For Just Once no case matches, so CommandText still holds the

@@ -11,6 +11,11 @@ Module modTCB
         Return CStr(Year(dteDate)) & "/" & CStr(Month(dteDate)) & "/" & CStr(Microsoft.VisualBasic.Day(dteDate))
     End Function
 
+    Public Function JetDate(ByVal dteDate As Date) As String
+        'Returns Date and time as a #...# literal takes them: Jet reads it month first, whatever the regional settings
+        Return dteDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     Public Function StripZeros(ByVal strText As String) As String
         'Removes any leading 0's
         StripZeros = Trim(strText)

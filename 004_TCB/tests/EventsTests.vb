@@ -166,6 +166,27 @@ Public Class EventsTests
         reg.Close()
     End Sub
 
+    ' Under a locale that writes the day first, posting a due event on the 2nd still stores the 2nd
+    ' as its last date and moves its due date on by a month.
+    <Fact>
+    Public Sub DueEventIsPostedUnderADayFirstLocale()
+        NewDataFolder()
+        Acct("Main")
+        Dim due As Date = New Date(Today.Year, Today.Month, 2).AddMonths(-1)
+        AddEvent("E", "RENT", 4, due, 500)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        strAcctType = "C"
+        Dim reg As New frmCheckbook
+        Try
+            Shown(reg, Reply(DialogResult.Yes), Save)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal({due.AddMonths(1), due}, {Events.Rows(0)!DueDate, Events.Rows(0)!LastOccur})
+        reg.Close()
+    End Sub
+
     ' Posting a due event moves its due date on by one period of each kind; Just Once stays put and
     ' is offered whatever its final date.
     <Fact>
