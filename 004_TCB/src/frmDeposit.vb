@@ -89,11 +89,12 @@ Public Class frmDeposit
             .Parameters.AddWithValue("@eventid", Val(txtTranID.Tag))
             ' execute the query
             Try
-                ' A failed insert is only shown in a message box; the code below still clears the
-                ' fields.
+                ' A failed insert is shown in a message box and the entered fields are kept.
                 .ExecuteNonQuery()
             Catch explosion As Exception
                 MessageBox.Show(explosion.ToString)
+                conCNT.Close()
+                Return
             End Try
 
             ' close the database connection
