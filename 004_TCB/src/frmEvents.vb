@@ -217,9 +217,11 @@ Public Class frmEvents
         Try
             cm.ExecuteNonQuery()
         Catch ex As Exception
-            ' The SQL text is shown with the error. Whether or not the statement succeeds, the
-            ' form is cleared and the grid reloaded afterwards.
+            ' The SQL text is shown with the error. On failure the form keeps its data; on
+            ' success the form is cleared and the grid reloaded afterwards.
             MessageBox.Show(cm.CommandText & vbCrLf & vbCrLf & ex.ToString)
+            cn.Close()
+            Exit Sub
         End Try
 
         cn.Close()
@@ -310,20 +312,22 @@ Public Class frmEvents
         End If
     End Sub
 
-    Private Sub dteDueDate_KeyPressEvent(ByVal sender As System.Object, ByVal e As AxEditLib._DfpDateTime_KeyPressEvent)
-        If e.keyAscii = 13 Then txtAmount.Focus()
+    Private Sub dteDueDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dteDueDate.KeyPress
+        If e.KeyChar = Chr(13) Then txtAmount.Focus()
     End Sub
 
     Private Sub txtAmount_KeyPressEvent(ByVal sender As System.Object, ByVal e As AxEditLib._DfpDoubleSingle_KeyPressEvent) Handles txtAmount.KeyPressEvent
-        If e.keyAscii = 13 Then dteLastDate.Focus()
+        If e.keyAscii = 13 Then
+            If Not dteLastDate.Focus() Then dteFinalDate.Focus()
+        End If
     End Sub
 
-    Private Sub dteLastDate_KeyPressEvent(ByVal sender As System.Object, ByVal e As AxEditLib._DfpDateTime_KeyPressEvent)
-        If e.keyAscii = 13 Then dteFinalDate.Focus()
+    Private Sub dteLastDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dteLastDate.KeyPress
+        If e.KeyChar = Chr(13) Then dteFinalDate.Focus()
     End Sub
 
-    Private Sub dteFinalDate_KeyPressEvent(ByVal sender As System.Object, ByVal e As AxEditLib._DfpDateTime_KeyPressEvent)
-        If e.keyAscii = 13 Then btnSave.Focus()
+    Private Sub dteFinalDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dteFinalDate.KeyPress
+        If e.KeyChar = Chr(13) Then btnSave.Focus()
     End Sub
 
     ''' <summary>
@@ -335,15 +339,20 @@ Public Class frmEvents
         Spread1.Row = e.row
         ' Column 0 is the RecID written by FillGrid.
         Spread1.Col = 0
-        cboAccounts.Tag = Spread1.Text
+        Dim strRecID As String = Spread1.Text
 
         ' CREATE CONNECTION TO DATABASE
         Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strDataPath & "tcb.mdb;Persist Security Info=False;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
-        ' Val keeps the Tag numeric inside the SQL text.
-        Dim da As New OleDbDataAdapter("select * from events where recid=" & CStr(Val(cboAccounts.Tag)), cn)
+        ' Val keeps the RecID numeric inside the SQL text.
+        Dim da As New OleDbDataAdapter("select * from events where recid=" & CStr(Val(strRecID)), cn)
         Dim dt As New DataTable
 
         da.Fill(dt)
+        If dt.Rows.Count = 0 Then
+            cn.Close()
+            Exit Sub
+        End If
+        cboAccounts.Tag = strRecID
 
         For iMonths As Integer = 0 To cboAccounts.Items.Count - 1
             ' If no account match is found and the end of the list is reached, exit - otherwise a crash
@@ -395,7 +404,11 @@ Public Class frmEvents
         cm.Connection = cn
 
         cm.CommandText = "delete from events where recid=" & CStr(Val(cboAccounts.Tag))
-        cm.ExecuteNonQuery()
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            cn.Close()
+        End Try
 
         ' Close the database
         cn.Close()

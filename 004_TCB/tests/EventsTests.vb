@@ -62,6 +62,9 @@ Public Class EventsTests
         Dim f As New frmEvents
         Shown(f)
         Assert.Equal({"PAY", "RENT"}, Sheet(f.Spread1).Select(Function(r) r.Split("|"c)(0)))
+        ' The heading row holds no event: a double-click there loads nothing.
+        Raise(f.Spread1.Controls(0), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.False(f.btnDelete.Enabled)
 
         f.cboAccounts.SelectedIndex = 0
         f.optExpense.Checked = True
