@@ -106,6 +106,7 @@ Public Class frmFixEntry
         Dim objCmd As New OleDb.OleDbCommand
 
         objCon.Open()
+        Try
         objCmd.Connection = objCon
 
 
@@ -123,7 +124,9 @@ Public Class frmFixEntry
 
         objCmd.ExecuteNonQuery()
 
-        objCon.Close()
+        Finally
+            objCon.Close()
+        End Try
         objCmd = Nothing
         objCon = Nothing
 
