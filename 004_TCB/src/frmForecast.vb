@@ -54,6 +54,7 @@ Partial Public Class frmForecast
 
         ' Open the connection and get the current balance from the database.
         oConn.Open()
+        Try
         oCommand.Connection = oConn
 
         ' Fill the adapter from the database.
@@ -66,7 +67,7 @@ Partial Public Class frmForecast
 
         ' SUM returns a single row whose value is Null when there are no checking rows, so the
         ' balance then stays 0.
-        If Not IsDBNull(oDS.Rows(0).Item("Balance")) Then
+        If oDS.Rows.Count > 0 AndAlso Not IsDBNull(oDS.Rows(0).Item("Balance")) Then
             dblCurrentBalance = CDbl(oDS.Rows(0).Item("Balance"))
         End If
 
@@ -299,7 +300,9 @@ Partial Public Class frmForecast
         Me.CenterToScreen()
 
         ' Clean up database objects.
-        oConn.Close()
+        Finally
+            oConn.Close()
+        End Try
 
         ' Clear the table.
         oDS.Clear()
