@@ -45,7 +45,7 @@ Public Class frmImport
                     Spread1.Col = 5
                     cmdImport.CommandText = cmdImport.CommandText & "'" & FixText(Spread1.Text) & "')"
                     ' A failed insert is swallowed and the loop goes on to the next row.
-                    Try : cmdImport.ExecuteNonQuery() : Catch ex As Exception : End Try
+                    Try : cmdImport.ExecuteNonQuery() : Catch ex As Exception : Continue For : End Try
                     System.Windows.Forms.Application.DoEvents()
                     ' The highest recid is taken as the id of the account just inserted, so this
                     ' lookup must directly follow the insert.
@@ -145,7 +145,7 @@ Public Class frmImport
                         Spread1.Row = idx
                         dtImport.Clear()
                         Spread1.Col = 8
-                        cmdImport.CommandText = "select * from events where eventabbr='" & FixText(Spread1.Text) & "'"
+                        cmdImport.CommandText = "select * from events where eventabbr='" & Microsoft.VisualBasic.Left(FixText(Spread1.Text), 10) & "'"
                         daImport.SelectCommand = cmdImport
                         daImport.Fill(dtImport)
                         ' A transaction whose abbreviation matches no event gets eventid 0.
@@ -170,6 +170,7 @@ Public Class frmImport
                         Spread1.Col = 5
                         ' Column 5 is stored as positive and column 6 as negative. If both are
                         ' filled, column 6 wins: 100 and 25 gives -25.
+                        dblAmt = 0
                         If Spread1.Text > "" Then dblAmt = CDbl(Val(Spread1.Value))
                         Spread1.Col = 6
                         If Spread1.Text > "" Then dblAmt = -(CDbl(Val(Spread1.Value)))
@@ -188,7 +189,7 @@ Public Class frmImport
 
         ' Reconciled entries dated before one month ago are archived. A run on 15 March archives
         ' those before 15 February.
-        cmdImport.CommandText = "update detail set archived=true where reconciled and trandate<#" & DateAdd(DateInterval.Month, -1, Now) & "#"
+        cmdImport.CommandText = "update detail set archived=true where reconciled and trandate<#" & JetDate(DateAdd(DateInterval.Month, -1, Now)) & "#"
         Try : cmdImport.ExecuteNonQuery() : Catch ex As Exception : End Try
         System.Windows.Forms.Application.DoEvents()
 

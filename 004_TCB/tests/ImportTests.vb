@@ -30,8 +30,9 @@ Public Class ImportTests
     End Sub
 
     ' The form's mapping: books 1, 2 and 3 are types C, S and R (only those whose account file
-    ' loads are replaced; all entries go), events hang on the first checking account, and only
-    ' reconciled entries older than a month are archived.
+    ' loads are replaced; all entries go), events hang on the first checking account, an entry
+    ' finds its event by the abbreviation cut to 10 characters and without amounts stores 0, and
+    ' only reconciled entries older than a month are archived.
     <Fact> Public Sub Import_MapsAccountsEventsAndEntries()
         NewDataFolder()
         Query("insert into accts (accttype, acctname) values ('R', 'Kept card'), ('C', 'Old')")
@@ -39,7 +40,7 @@ Public Class ImportTests
         Dim recent As Date = Today.AddDays(-5)
         Dim w As String = OldInstall("accts1.tcb", "1001|First|a1|a2|p;1002|Second|||", "accts2.tcb", "2001|Saver|||",
                                      "events.tcb", "Deposit|Employer|PAY|Bi-Weekly|2|none|1000|1/1/2020|||||;Payment|Power Co|POWERBILL-LONG|Just Once|0|3/1/2020|12.5||6/1/2020|Box 1|City|A-1|555",
-                                     "Cbook2.tcb", "1|7|1/15/2020|Paycheck|1000|||PAY|memo;0|8|1/20/2020|Cash||20|||;1|9|" & recent.ToString("M/d/yyyy", Globalization.CultureInfo.InvariantCulture) & "|Food||35.5|||",
+                                     "Cbook2.tcb", "1|7|1/15/2020|Paycheck|1000|||PAY|memo;0|8|1/20/2020|Cash||20|||;1|9|" & recent.ToString("M/d/yyyy", Globalization.CultureInfo.InvariantCulture) & "|Food||35.5|||;0|10|2/1/2020|Power bill||12.5||POWERBILL-LONG|;0|11|2/2/2020|Note|||||",
                                      "Sbook1.tcb", "0|1|1/2/2020|Interest|2.5|||")
         Dim cd As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = w
@@ -54,7 +55,7 @@ Public Class ImportTests
         Assert.Equal("3|D|PAY|Employer|2|True||1000|2020-01-01|||||;3|P|POWERBILL-|Power Co|9|False|2020-03-01|12.5||2020-06-01|Box 1|City|A-1|555",
                      Rows("select acctid, eventtype, eventabbr, source, occurs, remind, date(duedate), amount, date(lastoccur), date(finaldate), address1, address2, acctnum, phone from events"))
         Assert.Equal("C|4|0000000007|2020-01-15|Paycheck|1000|memo|1|True|True;C|4|0000000008|2020-01-20|Cash|-20||0|False|False;" &
-                     "C|4|0000000009|" & recent.ToString("yyyy-MM-dd") & "|Food|-35.5||0|True|False;S|5|0000000001|2020-01-02|Interest|2.5||0|False|False",
+                     "C|4|0000000009|" & recent.ToString("yyyy-MM-dd") & "|Food|-35.5||0|True|False;C|4|0000000010|2020-02-01|Power bill|-12.5||2|False|False;C|4|0000000011|2020-02-02|Note|0||0|False|False;S|5|0000000001|2020-01-02|Interest|2.5||0|False|False",
                      Rows("select accttype, acctid, tranid, date(trandate), trandesc, tranamt, tranmemo, eventid, reconciled, archived from detail"))
     End Sub
 End Class
