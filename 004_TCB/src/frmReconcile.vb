@@ -14,9 +14,11 @@ Public Class frmReconcile
         ' two fills.
         cn.Open()
         sqlComm.Connection = cn
-        ' A sum over no rows is Null, and the field then keeps whatever it already showed.
+        ' A sum over no rows is Null, and the field then shows zero.
         If Not IsDBNull(rsCalc.Rows(0)("Debits")) Then
             txtDebits.Text = FormatNumber(-rsCalc.Rows(0)("Debits"), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        Else
+            txtDebits.Text = FormatNumber(0, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
         End If
 
         sqlComm.CommandText = "select sum(tranamt) as Credits from detail where tranamt>0 and not reconciled and acctid=" & Val(Tag)
@@ -27,6 +29,8 @@ Public Class frmReconcile
         sqlSumD.Fill(rsCalc)
         If Not IsDBNull(rsCalc.Rows(0)("Credits")) Then
             txtCredits.Text = FormatNumber(rsCalc.Rows(0)("Credits"), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        Else
+            txtCredits.Text = FormatNumber(0, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
         End If
 
         sqlComm.CommandText = "select sum(tranamt) as Balance from detail where acctid=" & Val(Tag)

@@ -58,7 +58,7 @@ Public Class ReconcileTests
         Entry(2, 4, Today, "Elsewhere", -70)
         Entry(2, 5, Today, "Elsewhere", 90)
         Dim reg = Register()
-        Assert.Contains("|5.00||475.00|470.00|5.00|You are OUT OF BALANCE.|", Reconcile(reg, "475", Point.Empty))
+        Assert.Contains("|5.00|0.00|475.00|470.00|5.00|You are OUT OF BALANCE.|", Reconcile(reg, "475", Point.Empty))
         reg.Close()
     End Sub
 End Class
