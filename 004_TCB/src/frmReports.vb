@@ -125,6 +125,7 @@ Public Class frmReports
         'Open the DB and get the data
         cmd.Connection = conDatabase
         conDatabase.Open()
+        Try
         ' If Fill fails, the dialog shows the SQL text and the exception. Execution then
         ' continues, so the sheet is built from whatever rows the table holds, possibly none.
         Try
@@ -206,7 +207,9 @@ Public Class frmReports
             End With
         End With
 
-        conDatabase.Close()
+        Finally
+            conDatabase.Close()
+        End Try
         rsReportData.Clear()
         rsReportData = Nothing
         cmd = Nothing
@@ -548,7 +551,7 @@ Public Class frmReports
         conDatabase = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strDataPath & "tcb.mdb;Persist Security Info=False;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         ' The query takes everything from one year back; the month bounds below trim that to the
         ' 12 labelled months.
-        adpReportData = New OleDb.OleDbDataAdapter("select * from detail where accttype='c' and trandate>#" & CStr(DateAdd(DateInterval.Year, -1, Now)) & "#", conDatabase)
+        adpReportData = New OleDb.OleDbDataAdapter("select * from detail where accttype='c' and trandate>#" & JetDate(DateAdd(DateInterval.Year, -1, Now)) & "#", conDatabase)
         cmd = New OleDb.OleDbCommand
         rsReportData = New DataTable
 
@@ -645,7 +648,7 @@ Public Class frmReports
             If statm2 < 1 Then statm2 = 12 : statm = statm - 1
         Next
         conDatabase = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strDataPath & "tcb.mdb;Persist Security Info=False;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
-        adpReportData = New OleDb.OleDbDataAdapter("select * from detail where accttype='c' and trandate>#" & CStr(DateAdd(DateInterval.Year, -1, Now)) & "#", conDatabase)
+        adpReportData = New OleDb.OleDbDataAdapter("select * from detail where accttype='c' and trandate>#" & JetDate(DateAdd(DateInterval.Year, -1, Now)) & "#", conDatabase)
         cmd = New OleDb.OleDbCommand
         rsReportData = New DataTable
 
