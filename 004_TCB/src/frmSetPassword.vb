@@ -24,11 +24,14 @@ Public Class frmSetPassword
             dbcomm = New Data.OleDb.OleDbCommand
             dbcomm.Connection = dbconn
             dbconn.Open()
-            strSQL = "update accts set acctphone=? where accttype='@'"
-            dbcomm.CommandText = strSQL
-            dbcomm.Parameters.AddWithValue("acctphone", txtPassword.Text)
-            dbcomm.ExecuteNonQuery()
-            dbconn.Close()
+            Try
+                strSQL = "update accts set acctphone=? where accttype='@'"
+                dbcomm.CommandText = strSQL
+                dbcomm.Parameters.AddWithValue("acctphone", txtPassword.Text)
+                dbcomm.ExecuteNonQuery()
+            Finally
+                dbconn.Close()
+            End Try
             dbcomm = Nothing
             dbconn = Nothing
             Me.Close()
