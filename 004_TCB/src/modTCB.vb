@@ -1,6 +1,6 @@
 Module modTCB
 
-    Public strDataPath As String = CurDir()        'MUST end with a backslash
+    Public strDataPath As String = CurDir().TrimEnd("\"c) & "\"        'MUST end with a backslash
     Public strRegInfo As String = "NOT YET REGISTERED!!! Visit www.registration.example to complete the registration process."
     Public strAcctType As String = ""
     Public intRecords As Int32 = 0
