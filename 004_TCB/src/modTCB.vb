@@ -1,6 +1,6 @@
 Module modTCB
 
-    Public strDataPath As String = CurDir()        'MUST end with a backslash
+    Public strDataPath As String = CurDir().TrimEnd("\"c) & "\"        'MUST end with a backslash
     Public strRegInfo As String = "NOT YET REGISTERED!!! Visit www.registration.example to complete the registration process."
     Public strAcctType As String = ""
     Public intRecords As Int32 = 0
@@ -9,6 +9,11 @@ Module modTCB
     Public Function JustDate(ByVal dteDate As Date) As String
         'Returns Date without Time portion
         Return CStr(Year(dteDate)) & "/" & CStr(Month(dteDate)) & "/" & CStr(Microsoft.VisualBasic.Day(dteDate))
+    End Function
+
+    Public Function JetDate(ByVal dteDate As Date) As String
+        'Returns Date and time as a #...# literal takes them: Jet reads it month first, whatever the regional settings
+        Return dteDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Public Function StripZeros(ByVal strText As String) As String

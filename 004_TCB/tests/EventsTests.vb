@@ -62,6 +62,9 @@ Public Class EventsTests
         Dim f As New frmEvents
         Shown(f)
         Assert.Equal({"PAY", "RENT"}, Sheet(f.Spread1).Select(Function(r) r.Split("|"c)(0)))
+        ' The heading row holds no event: a double-click there loads nothing.
+        Raise(f.Spread1.Controls(0), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.False(f.btnDelete.Enabled)
 
         f.cboAccounts.SelectedIndex = 0
         f.optExpense.Checked = True
@@ -163,6 +166,27 @@ Public Class EventsTests
         Assert.Equal(Today.AddDays(-2), d!TranDate)
         Assert.Equal({Today.AddDays(-2).AddMonths(1), Today.AddDays(-2)}, {Events.Rows(0)!DueDate, Events.Rows(0)!LastOccur})
         Assert.Contains("RENT", Sheet(reg.Spread1).Single)
+        reg.Close()
+    End Sub
+
+    ' Under a locale that writes the day first, posting a due event on the 2nd still stores the 2nd
+    ' as its last date and moves its due date on by a month.
+    <Fact>
+    Public Sub DueEventIsPostedUnderADayFirstLocale()
+        NewDataFolder()
+        Acct("Main")
+        Dim due As Date = New Date(Today.Year, Today.Month, 2).AddMonths(-1)
+        AddEvent("E", "RENT", 4, due, 500)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        strAcctType = "C"
+        Dim reg As New frmCheckbook
+        Try
+            Shown(reg, Reply(DialogResult.Yes), Save)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal({due.AddMonths(1), due}, {Events.Rows(0)!DueDate, Events.Rows(0)!LastOccur})
         reg.Close()
     End Sub
 
