@@ -52,7 +52,7 @@ End Class
 Public Class EventsTests
     Inherits BookTests
 
-    ' Job 1: the Events screen lists, adds, edits, deletes and prints events.
+    ' The Events screen lists, adds, edits, deletes and prints events.
     <Fact>
     Public Sub EventsScreenAddsEditsDeletesAndPrints()
         NewDataFolder()
@@ -142,7 +142,7 @@ Public Class EventsTests
         f.Close()
     End Sub
 
-    ' Job 2: opening a checking register offers a due expense; Yes opens the check form filled from
+    ' Opening a checking register offers a due expense; Yes opens the check form filled from
     ' it, and saving there posts the entry and moves the event on by its period.
     <Fact>
     Public Sub DueEventIsPostedFromTheRegister()

@@ -12,7 +12,7 @@ Public Class ForecastTests
         End Select
     End Function
 
-    ' Job 4: a year of days from today with each event's amounts on its due days, income green and
+    ' A year of days from today with each event's amounts on its due days, income green and
     ' expense red, the running balance from the checking accounts, and the other days hidden; Print.
     <Fact>
     Public Sub ForecastShowsAYearOfEvents()

@@ -27,7 +27,7 @@ Public Class ReconcileTests
         Return reg
     End Function
 
-    ' Job 3: Reconcile from the register shows the unreconciled debits and credits, the balance,
+    ' Reconcile from the register shows the unreconciled debits and credits, the balance,
     ' what it should be and the difference; the balance typed and the window's place come back.
     <Fact>
     Public Sub ReconcileFromTheRegister()

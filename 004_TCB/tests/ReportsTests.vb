@@ -51,7 +51,7 @@ Public Class ReportsTests
     Private Shared ReadOnly Kept() As String = {"11|Landlord|100.00|RENT", "12|Gas Co|40.00|GAS", "13|Gas Co|45.00|GAS", "14|Landlord|100.00|RENT"}.
         Zip({M0.AddMonths(-2), M0.AddMonths(-2).AddDays(5), M0.AddMonths(-1), M0}, Function(r, d) CStr(d) & "|" & r & "|memo").ToArray
 
-    ' Job 5: the expense report lists the ticked accounts' entries of the ticked events in the range,
+    ' The expense report lists the ticked accounts' entries of the ticked events in the range,
     ' by date, as spent, with a subtotal per month and a grand total.
     <Fact>
     Public Sub ExpenseReportWithMonthSubtotals()
@@ -79,7 +79,7 @@ Public Class ReportsTests
         Assert.Equal({b, c, a, d, "", "|||285.00"}, Expenses(Sub(r) r.optSortPayeeDate.Checked = True))
     End Sub
 
-    ' Job 6: the expense events due in the next N days, today counting, each repeat by its period,
+    ' The expense events due in the next N days, today counting, each repeat by its period,
     ' and their total.
     <Fact>
     Public Sub CashRequirementReport()
@@ -94,7 +94,7 @@ Public Class ReportsTests
         f.Close()
     End Sub
 
-    ' Job 7: the chosen account's entries in the range of check numbers, in number order.
+    ' The chosen account's entries in the range of check numbers, in number order.
     <Fact>
     Public Sub CheckRegisterReport()
         Seed()
@@ -111,7 +111,7 @@ Public Class ReportsTests
         f.Close()
     End Sub
 
-    ' Job 8: Print sends the report shown, under its title, to the printer stand-in; the chart
+    ' Print sends the report shown, under its title, to the printer stand-in; the chart
     ' can't be printed and says so.
     <Fact>
     Public Sub PrintSendsTheReportWithItsTitle()
@@ -134,7 +134,7 @@ Public Class ReportsTests
         f.Close()
     End Sub
 
-    ' Job 9: the 12-month chart, 2D and 3D, sums the checking entries of the last twelve months per
+    ' The 12-month chart, 2D and 3D, sums the checking entries of the last twelve months per
     ' month into expenses and income.
     <Fact>
     Public Sub TwelveMonthChart()
