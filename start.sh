@@ -5,10 +5,10 @@
 set -e
 cd "$(dirname "$0")"
 data=${1:-data}
-exe=004_TCB/src/bin/Release/net48/TCB.exe
-[ -f "$exe" ] || dotnet build 004_TCB/src/TCB.vbproj -c Release -nologo -v q -clp:ErrorsOnly
+exe=TCB/src/bin/Release/net48/TCB.exe
+[ -f "$exe" ] || dotnet build TCB/src/TCB.vbproj -c Release -nologo -v q -clp:ErrorsOnly
 mkdir -p "$data"
-[ -n "$(ls "$data" | grep -i -x -e tcb.mdb -e tcb.bak)" ] || sqlite3 "$data/tcb.mdb" < 004_TCB/src/tcb.sql
+[ -n "$(ls "$data" | grep -i -x -e tcb.mdb -e tcb.bak)" ] || sqlite3 "$data/tcb.mdb" < TCB/src/tcb.sql
 data=$(cd "$data" && pwd)
 export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then exec mono "$exe" "$data"; else exec xvfb-run -a mono "$exe" "$data"; fi
