@@ -407,11 +407,9 @@ Public Class frmEvents
         Try
             cm.ExecuteNonQuery()
         Finally
+            ' Close the database
             cn.Close()
         End Try
-
-        ' Close the database
-        cn.Close()
         cm = Nothing : cn = Nothing
         ' ----------------------------------------
 

@@ -92,7 +92,6 @@ Partial Public Class frmForecast
         ' With no events the form closes before the grid is ever shown.
         If oDS.Rows.Count = 0 Then
             MsgBox("You have no events yet.")
-            oConn.Close()
             Me.Close()
 
             Return
