@@ -1,4 +1,7 @@
 using System;
+using System.Linq;
+using System.Linq.Expressions;
+using System.Reflection;
 using System.ComponentModel;
 using System.Runtime.InteropServices;
 using System.Windows.Forms;
@@ -38,6 +41,25 @@ public class AxfpDoubleSingleTests
             Assert.Equal("1,234.50", amount.Text);
             Assert.Equal("1234.5", amount.Value);
             Assert.Equal('0', (char)keyAscii);
+        }
+    }
+
+    // Every control's event provider: removing a handler with none added (before the first add, or
+    // after the last remove) leaves things as they are.
+    [Fact]
+    public void RemovingAHandlerThatWasNeverAddedDoesNothing()
+    {
+        var providers = typeof(EditLib._DfpDoubleSingle_Event).Assembly.GetTypes()
+            .Where(t => t.Name.EndsWith("_EventProvider")).ToList();
+        Assert.Equal(6, providers.Count);
+        foreach (var type in providers)
+        {
+            object provider = Activator.CreateInstance(type, BindingFlags.Instance | BindingFlags.Public | BindingFlags.NonPublic, null, new object[] { null }, null);
+            foreach (var e in type.GetEvents())
+            {
+                var parameters = e.EventHandlerType.GetMethod("Invoke").GetParameters().Select(p => Expression.Parameter(p.ParameterType));
+                e.RemoveEventHandler(provider, Expression.Lambda(e.EventHandlerType, Expression.Empty(), parameters).Compile());
+            }
         }
     }
 }

@@ -120,7 +120,7 @@ namespace EditLib
 			{
 				// Count is read before anything is removed, so a value of 1 means the helper about
 				// to be removed is the only subscription left for any event.
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				// Scanning by index is safe even though RemoveAt shifts later entries, because the
 				// loop breaks right after the first removal.
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
@@ -206,7 +206,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -274,7 +274,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -342,7 +342,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -409,7 +409,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -476,7 +476,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -543,7 +543,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -609,7 +609,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -676,7 +676,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -743,7 +743,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -810,7 +810,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -877,7 +877,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -944,7 +944,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1011,7 +1011,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1077,7 +1077,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1145,7 +1145,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1212,7 +1212,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1279,7 +1279,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1346,7 +1346,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);
@@ -1414,7 +1414,7 @@ namespace EditLib
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int sinkHelperIndex = 0 ; sinkHelperIndex < tmpCount ; sinkHelperIndex++)
 				{
 					_DfpCurrency_SinkHelper tmpSinkHelper = ((_DfpCurrency_SinkHelper) m_aEventSinkHelpers[sinkHelperIndex]);

@@ -110,7 +110,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 				// example, with a Click helper at index 0 and this helper at index 1, numListeners
 				// is 2. Index 0 is skipped because its m_OLEStartDragDelegate is null, index 1
 				// matches and is unadvised, and the connection stays open for the Click handler.
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				// If no helper matches, the loop simply ends, and neither the list nor the
 				// connection changes.
 				for (int i = 0; i < numListeners; i++)
@@ -181,7 +181,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -235,7 +235,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -289,7 +289,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -344,7 +344,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -398,7 +398,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -452,7 +452,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -506,7 +506,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -560,7 +560,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -614,7 +614,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -668,7 +668,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -722,7 +722,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -776,7 +776,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -830,7 +830,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -884,7 +884,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -938,7 +938,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -992,7 +992,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -1046,7 +1046,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -1100,7 +1100,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -1154,7 +1154,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -1208,7 +1208,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];
@@ -1262,7 +1262,7 @@ internal sealed partial class _DfpDateTime_EventProvider : _DfpDateTime_Event, S
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int numListeners = this.m_aEventSinkHelpers.Count;
+				int numListeners = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int i = 0; i < numListeners; i++)
 				{
 					_DfpDateTime_SinkHelper sinkHelper = (_DfpDateTime_SinkHelper) m_aEventSinkHelpers[i];

@@ -143,7 +143,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			{
 				// Count is read before anything is removed. The last-handler test below depends on
 				// this value from before the removal.
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				// With an empty list the loop is skipped and the call does nothing.
@@ -232,7 +232,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -308,7 +308,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -384,7 +384,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -461,7 +461,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -538,7 +538,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -614,7 +614,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -691,7 +691,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -768,7 +768,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -845,7 +845,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -921,7 +921,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -998,7 +998,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1074,7 +1074,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1151,7 +1151,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1227,7 +1227,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1303,7 +1303,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1380,7 +1380,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1456,7 +1456,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1532,7 +1532,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )
@@ -1608,7 +1608,7 @@ internal sealed partial class _DfpDoubleSingle_EventProvider : _DfpDoubleSingle_
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int nEventSinkCount = m_aEventSinkHelpers.Count;
+				int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 
 				if( 0 < nEventSinkCount )

@@ -135,7 +135,7 @@ namespace EditLib
                     // count is the size of the shared list across all events, not just
                     // OLEStartDrag handlers. It is read once and not refreshed after RemoveAt,
                     // which works because the loop stops right after any removal.
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     // Linear search for the first match; with an empty list the body never runs
                     // and the remove does nothing. Example: with list [A, B, C] and value equal to
@@ -225,7 +225,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -299,7 +299,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -373,7 +373,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -447,7 +447,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -521,7 +521,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -596,7 +596,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -671,7 +671,7 @@ namespace EditLib
                 {
                     // count includes helpers from every event. For example, two MouseMove handlers
                     // and one Click handler give a count of 3.
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -742,7 +742,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -812,7 +812,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -884,7 +884,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -953,7 +953,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1023,7 +1023,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1095,7 +1095,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1168,7 +1168,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1243,7 +1243,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1316,7 +1316,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1389,7 +1389,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1461,7 +1461,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {
@@ -1535,7 +1535,7 @@ namespace EditLib
                 Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     while (0 < count)
                     {

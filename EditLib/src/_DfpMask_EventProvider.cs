@@ -145,7 +145,7 @@ namespace EditLib
                 // The count is taken before any removal. The loop breaks right after RemoveAt, so
                 // the shrinking list never causes an out-of-range index, and this value is still
                 // the size before removal for the last-sink test.
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -225,7 +225,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -302,7 +302,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -374,7 +374,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -447,7 +447,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -519,7 +519,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -589,7 +589,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -661,7 +661,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -729,7 +729,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -800,7 +800,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -869,7 +869,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -938,7 +938,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1007,7 +1007,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1075,7 +1075,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1143,7 +1143,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1212,7 +1212,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1281,7 +1281,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1348,7 +1348,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1417,7 +1417,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];
@@ -1486,7 +1486,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int nEventSinkCount = m_aEventSinkHelpers.Count;
+                int nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < nEventSinkCount; i++)
                 {
                     _DfpMask_SinkHelper SinkHelper = (_DfpMask_SinkHelper)m_aEventSinkHelpers[i];

@@ -581,7 +581,7 @@ namespace EditLib
                 // Read once before anything is removed, and it counts helpers for all events, not
                 // just this one. Example: with three helpers advised, removing one sees count 3,
                 // so the connection stays and two helpers remain.
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 // Looping up to the captured count works because the method returns right after
                 // its only RemoveAt, before the list shifts under the index.
                 for (int i = 0; i < count; i++)
@@ -638,7 +638,7 @@ namespace EditLib
             {
                 // Counts helpers for every event, so removing the only OLESetData handler still
                 // keeps the connection while other handlers are listed.
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -672,7 +672,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -704,7 +704,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -738,7 +738,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -770,7 +770,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -802,7 +802,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -834,7 +834,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -868,7 +868,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -900,7 +900,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -932,7 +932,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -964,7 +964,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -996,7 +996,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1028,7 +1028,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1060,7 +1060,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1092,7 +1092,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1124,7 +1124,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1156,7 +1156,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1188,7 +1188,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -1221,7 +1221,7 @@ namespace EditLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DfpText_SinkHelper helper = (_DfpText_SinkHelper) this.m_aEventSinkHelpers[i];
