@@ -17,7 +17,7 @@ Partial Public Class frmGetPassword
     Private Sub frmGetPassword_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Runs on every close, by OK or the window box. A mismatch with the caller's Tag ends the
         ' application.
-        If txtPassword.Text <> Me.Tag Then
+        If HashPassword(txtPassword.Text, Me.Tag) <> Me.Tag Then
             MessageBox.Show("Invalid password.")
             End
         End If

@@ -27,7 +27,7 @@ Public Class frmSetPassword
             Try
                 strSQL = "update accts set acctphone=? where accttype='@'"
                 dbcomm.CommandText = strSQL
-                dbcomm.Parameters.AddWithValue("acctphone", txtPassword.Text)
+                dbcomm.Parameters.AddWithValue("acctphone", IIf(txtPassword.Text = "", "", HashPassword(txtPassword.Text)))
                 dbcomm.ExecuteNonQuery()
             Finally
                 dbconn.Close()

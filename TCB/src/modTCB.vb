@@ -16,6 +16,20 @@ Module modTCB
         Return dteDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
+    Public Function HashPassword(ByVal strPassword As String, Optional ByVal strStored As String = "") As String
+        'Returns the password as it is stored: "$salt$hash" in Base64, the hash PBKDF2 of the password and salt.
+        'Given a stored value, uses its salt; one kept as typed (before hashing) comes back as typed, to compare alike
+        Dim bytSalt(15) As Byte
+        If System.Text.RegularExpressions.Regex.IsMatch(strStored, "^\$[A-Za-z0-9+/]{22}==\$[A-Za-z0-9+/]{27}=$") Then
+            bytSalt = Convert.FromBase64String(Split(strStored, "$")(1))
+        ElseIf strStored <> "" Then
+            Return strPassword
+        Else
+            System.Security.Cryptography.RandomNumberGenerator.Create().GetBytes(bytSalt)
+        End If
+        Return "$" & Convert.ToBase64String(bytSalt) & "$" & Convert.ToBase64String(New System.Security.Cryptography.Rfc2898DeriveBytes(strPassword, bytSalt, 10000).GetBytes(20))
+    End Function
+
     Public Function StripZeros(ByVal strText As String) As String
         'Removes any leading 0's
         StripZeros = Trim(strText)

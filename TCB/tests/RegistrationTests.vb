@@ -78,6 +78,15 @@ Public Class RegistrationTests
         End Using
         Assert.True(stays And closes)
         Assert.Equal(DBNull.Value, before)
-        Assert.Equal("secret", Query("select acctphone from accts").Rows(0)(0))
+        ' The password is kept hashed, not as typed. The start's prompt takes it, and one stored as
+        ' typed before (a mismatch would end the run).
+        Dim stored As String = Query("select acctphone from accts").Rows(0)(0)
+        Assert.DoesNotContain("secret", stored)
+        For Each kept As String In {stored, "secret"}
+            Using g As New frmGetPassword
+                g.Tag = kept : g.txtPassword.Text = "secret"
+                g.Show() : g.Close()
+            End Using
+        Next
     End Sub
 End Class
